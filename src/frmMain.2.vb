@@ -1,0 +1,250 @@
+Imports System.ComponentModel
+Imports System.IO
+Imports Microsoft.Win32
+Imports System.Runtime.InteropServices
+Imports System.Text
+
+
+Partial Public Class frmMain
+    Inherits System.Windows.Forms.Form
+
+
+#Region " Variables Declaration "
+
+#End Region
+
+#Region "Primary Function"
+    ''' <summary>
+    ''' Processes every listed file in order and writes its counts and status into the row's
+    ''' sub-items 2 and 3.
+    ''' </summary>
+    Private Sub initiateAnalyzingFiles()
+        duplicateCounter = 0
+        uniqueCounter = 0
+
+        Dim chkExcelComp As Boolean = chkOfficeComp2007()
+        Dim officeVersion As Integer
+
+        FileToProcess = ""
+        FileExtenstion = ""
+        txtEmails.Text = ""
+
+        Dim TotalFiles As Integer = 0
+
+
+        removeDuplicate = chkRemDups.Checked
+        Try
+            Dim g = CreateObject("Word.Application")
+            ' If Word cannot be created, officeVersion stays 0. The test below then treats the
+            ' machine as having Office 11 or older.
+            officeVersion = g.Version
+            g.Quit(False)
+            g = Nothing
+            Application.DoEvents()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+        'process and details of lstFiles
+
+
+        For Each lvi As ListViewItem In lstFiles.Items
+            'get the values for lvi
+            lvi.UseItemStyleForSubItems = True
+            lvi.EnsureVisible()
+            lvi.BackColor = Color.RoyalBlue
+            lvi.ForeColor = Color.AliceBlue
+            FileToProcess = lvi.SubItems(1).Text
+            ' Only the first three characters of the extension are kept, so ".doc" and ".docx"
+            ' both give ".do" and ".xls"/".xlsx" both give ".xl"; every routing test below works
+            ' on this prefix.
+            FileExtenstion = Strings.Mid(Path.GetExtension(FileToProcess), 1, 3).ToLower
+            G_Lvi = lvi
+            chkExt = Path.GetExtension(FileToProcess).ToLower
+            ' Per-file counters and flags are reset here because they are fields shared with the
+            ' worker and with extractNumbers.
+            dupNumbersCount_perFile = 0
+            NumbersCount_perFile = 0
+            chkEmailFound = False
+            lvi.SubItems(3).Text = "Processing..."
+            lblStatusPro.Text = "Processing..." & lvi.Text & vbCrLf & "File : " & lvi.Index + 1 & " / " & lstFiles.Items.Count
+            Application.DoEvents()
+            ' Any extension outside these six prefixes is read as plain text through txtTemp.
+            If FileExtenstion <> ".do" And FileExtenstion <> ".rt" And FileExtenstion <> ".xl" And FileExtenstion <> ".pp" And FileExtenstion <> ".pu" And FileExtenstion <> ".pd" Then
+                txtTemp.Text = ""
+                Try
+                    If DetectEncoding(FileToProcess) = "Unicode" Then
+                        txtTemp.LoadFile(FileToProcess, RichTextBoxStreamType.UnicodePlainText)
+                    Else
+                        txtTemp.LoadFile(FileToProcess, RichTextBoxStreamType.PlainText)
+                    End If
+
+                Catch ex As Exception
+                    errChk = True
+                    lvi.SubItems(3).Text = "File Format is not Supported or File is Corrupt!"
+                    ' Jumps past extraction. errChk makes the row red at fcfa.
+                    GoTo fcfa
+                End Try
+                Try
+                    With txtTemp
+                        extractNumbers(.Text)
+                    End With
+                    If removeDuplicate Then
+                        G_Lvi.SubItems(2).Text = "Unique: " & NumbersCount_perFile & ", Duplicate: " & dupNumbersCount_perFile
+                    Else
+                        G_Lvi.SubItems(2).Text = "Total Number: " & NumbersCount_perFile
+                    End If
+
+                Catch ex As Exception
+                    ' Even when extraction throws, the counts gathered so far are shown.
+                    If removeDuplicate Then
+                        G_Lvi.SubItems(2).Text = "Unique: " & NumbersCount_perFile & ", Duplicate: " & dupNumbersCount_perFile
+                    Else
+                        G_Lvi.SubItems(2).Text = "Total Number: " & NumbersCount_perFile
+                    End If
+                End Try
+
+            Else
+                If chkExcelComp = False And officeVersion <= 11 Then
+                    ' Five characters means a dot plus four letters, e.g. ".docx". With Office 11
+                    ' or older and no compatibility pack, such files are skipped. Continue For
+                    ' also skips the status and colour handling at fcfa, so the row keeps this
+                    ' message.
+                    If chkExt.Length = 5 And chkExt <> ".html" Then
+                        lvi.SubItems(3).Text = "Office Compatibility Pack for 2007 is NOT Installed..."
+                        Continue For
+                    End If
+                End If
+                Try
+                    ' The worker runs one file at a time. This loop pumps messages until it
+                    ' finishes, so the shared per-file fields are not overwritten and
+                    ' RunWorkerAsync is never called while the worker is busy.
+                    My_BgWorker.RunWorkerAsync()
+                    Do While My_BgWorker.IsBusy
+                        Application.DoEvents()
+                    Loop
+                    If removeDuplicate Then
+                        G_Lvi.SubItems(2).Text = "Unique: " & NumbersCount_perFile & ", Duplicate: " & dupNumbersCount_perFile
+                    Else
+                        G_Lvi.SubItems(2).Text = "Total Number: " & NumbersCount_perFile
+                    End If
+
+                Catch ex As Exception
+                    If removeDuplicate Then
+                        G_Lvi.SubItems(2).Text = "Unique: " & NumbersCount_perFile & ", Duplicate: " & dupNumbersCount_perFile
+                    Else
+                        G_Lvi.SubItems(2).Text = "Total Number: " & NumbersCount_perFile
+                    End If
+                End Try
+
+            End If
+fcfa:
+            If errChk = False Then
+                lvi.SubItems(3).Text = "Done..."
+
+                lvi.ForeColor = Color.RoyalBlue
+            Else
+                lvi.ForeColor = Color.DarkRed
+                ' errChk is cleared so the next file starts without an error.
+                errChk = False
+            End If
+
+            ' If the counts column is still empty, a message replaces it: a failed file was never
+            ' opened, and a finished file had no numbers.
+            If lvi.SubItems(3).Text <> "Done..." And lvi.SubItems(2).Text = "" Then
+                lvi.SubItems(2).Text = "File Couldn't be Opened!"
+            ElseIf lvi.SubItems(3).Text = "Done..." And lvi.SubItems(2).Text = "" Then
+                lvi.SubItems(2).Text = "Phone Numbers not Found!"
+            End If
+            lvi.BackColor = Color.Transparent
+            ' Stop is only checked between files, so the current file always completes.
+            If stopPro = True Then
+                Exit For
+            End If
+            Application.DoEvents()
+        Next
+
+        releaseObjects()
+        onOffPanelWhileProcessing(True)
+    End Sub
+
+    Private Sub startAnalyzingFiles()
+        ' ".rt" (RTF) goes through Word along with ".do".
+        If FileExtenstion = ".do" Or FileExtenstion = ".rt" Then
+            openWordFiles()
+        ElseIf FileExtenstion = ".xl" Then
+            openExcelFiles()
+        ElseIf FileExtenstion = ".pd" Then
+            openAndCountPdfFiles()
+        ElseIf FileExtenstion = ".pp" Then
+            openPowerPointFiles()
+        ElseIf FileExtenstion = ".pu" Then
+            openAndCountPublisherFiles()
+        End If
+    End Sub
+
+    Private Sub openWordFiles()
+
+        resetCounters()
+        Try
+            Dim oDoc As Object = Nothing
+            Dim wordWindowCount As Integer
+            Try
+                ' Reading Windows.Count checks whether the stored Word instance still works. If it
+                ' throws, a new hidden instance with alerts off is created.
+                wordWindowCount = oWord.Windows.Count
+            Catch ex As Exception
+                oWord = CreateObject("Word.Application")
+                oWord.DisplayAlerts = 0
+                oWord.Visible = False
+            End Try
+
+            Dim tempWindowCount As Integer
+            Try
+                tempWindowCount = oDocTemp.Windows.Count
+            Catch ex As Exception
+                oDocTemp = CreateObject("Word.Application")
+                oDocTemp.Visible = False
+            End Try
+
+            oWord.Visible = False
+            Dim officeVersion As Boolean
+
+            Try
+                ' Word 11 and older uses Documents.Open. If the first open throws, the catch
+                ' retries with Documents.Open.
+                officeVersion = If(oWord.Version <= 11, True, False)
+                If officeVersion = True Then
+                    oDoc = oWord.Documents.Open(FileName:=FileToProcess, ConfirmConversions:=False, ReadOnly:=False, AddToRecentFiles:=False, PasswordDocument:="", PasswordTemplate:="", Revert:=False, WritePasswordDocument:="", WritePasswordTemplate:="", Format:=0, Encoding:=65001, OpenAndRepair:=False)
+                Else
+                    oDoc = oWord.Documents.OpenNoRepairDialog(FileName:=FileToProcess, ConfirmConversions:=False, ReadOnly:=False, AddToRecentFiles:=False, PasswordDocument:="", PasswordTemplate:="", Revert:=False, WritePasswordDocument:="", WritePasswordTemplate:="", Format:=0, Encoding:=65001, OpenAndRepair:=False)
+                End If
+
+            Catch ex As Exception
+                oDoc = oWord.Documents.Open(FileName:=FileToProcess, ConfirmConversions:=False, ReadOnly:=False, AddToRecentFiles:=False, PasswordDocument:="", PasswordTemplate:="", Revert:=False, WritePasswordDocument:="", WritePasswordTemplate:="", Format:=0, Encoding:=65001, OpenAndRepair:=False)
+            End Try
+
+
+            ' Spelling and grammar display is off only while countWordFiles runs and is turned
+            ' back on afterwards.
+            oDoc.ShowGrammaticalErrors = False
+            oDoc.ShowSpellingErrors = False
+
+            countWordFiles()
+
+            oDoc.ShowGrammaticalErrors = True
+            oDoc.ShowSpellingErrors = True
+            releaseObjects()
+            oDoc = Nothing
+
+        Catch ex As Exception
+            Call SetText(lstFiles, G_Lvi.SubItems(3), ex.Message)
+            ' errChk is read by the loop in initiateAnalyzingFiles to mark the row as failed.
+            errChk = True
+        End Try
+
+    End Sub
+
+#End Region
+
+
+End Class
