@@ -244,7 +244,227 @@ fcfa:
 
     End Sub
 
+    Private Sub countWordFiles()
+        ' The body, then the parts that the "Text" tab's options choose.
+        Dim oPart As Object
+        With oWord.ActiveDocument
+            WordP = .Content.Text
+            If chkComment.Checked = True Then
+                For Each oPart In .Comments
+                    WordP = WordP & " " & oPart.Range.Text
+                Next
+            End If
+            If chkFootNote.Checked = True Then
+                For Each oPart In .Footnotes
+                    WordP = WordP & " " & oPart.Range.Text
+                Next
+            End If
+            If chkEndNote.Checked = True Then
+                For Each oPart In .Endnotes
+                    WordP = WordP & " " & oPart.Range.Text
+                Next
+            End If
+            If chkTextFrame.Checked = True Then
+                For Each oPart In .Shapes
+                    If oPart.TextFrame.HasText Then WordP = WordP & " " & oPart.TextFrame.TextRange.Text
+                Next
+            End If
+            For Each oSection As Object In .Sections
+                If chkHeader.Checked = True Then
+                    For Each oPart In oSection.Headers
+                        WordP = WordP & " " & oPart.Range.Text
+                    Next
+                End If
+                If chkFooter.Checked = True Then
+                    For Each oPart In oSection.Footers
+                        WordP = WordP & " " & oPart.Range.Text
+                    Next
+                End If
+            Next
+        End With
+        SetText(lstFiles, G_Lvi.SubItems(3), "Searching Document...")
+        If WordP <> "" Then extractNumbers(WordP)
+        WordP = ""
+    End Sub
+
+    Private Sub openAndCountPdfFiles()
+        resetCounters()
+        Try
+            oPDF = UglyToad.PdfPig.PdfDocument.Open(FileToProcess)
+            For Each oPage As UglyToad.PdfPig.Content.Page In oPDF.GetPages()
+                WordP = String.Join(" ", oPage.GetWords().Select(Function(w) w.Text))
+                SetText(lstFiles, G_Lvi.SubItems(3), "Searching Page..." & oPage.Number)
+                If WordP <> "" Then extractNumbers(WordP)
+                WordP = ""
+            Next
+            releaseObjects()
+        Catch ex As Exception
+            SetText(lstFiles, G_Lvi.SubItems(3), ex.Message)
+            errChk = True
+        End Try
+    End Sub
+
+    Private Sub openAndCountPublisherFiles()
+        resetCounters()
+        Try
+            ' Like PowerPoint, one Publisher instance is created once and reused across files.
+            If oPub Is Nothing Then
+                oPub = CreateObject("Publisher.Application")
+            End If
+            Dim oPubDoc As Object = oPub.Open(FileToProcess, True)
+            For Each oPage As Object In oPubDoc.Pages
+                For Each oShape As Object In oPage.Shapes
+                    If oShape.HasTextFrame Then WordP = WordP & " " & oShape.TextFrame.TextRange.Text
+                Next
+            Next
+            SetText(lstFiles, G_Lvi.SubItems(3), "Searching Publication...")
+            If WordP <> "" Then extractNumbers(WordP)
+            WordP = ""
+            releaseObjects()
+        Catch ex As Exception
+            SetText(lstFiles, G_Lvi.SubItems(3), ex.Message)
+            errChk = True
+        End Try
+    End Sub
+
+    Private Sub My_BgWorker_DoWork(ByVal sender As Object, ByVal e As DoWorkEventArgs) Handles My_BgWorker.DoWork
+        startAnalyzingFiles()
+    End Sub
+
 #End Region
 
+#Region "Helpers"
+    ''' <summary>
+    ''' Gives the matches of PhoneNumbersClass in text to lstNumbersList, on the form's thread.
+    ''' </summary>
+    Private Sub extractNumbers(ByVal text As String)
+        Dim PN As New PhoneNumbersClass
+        Dim oVar As MatchCollection = PN.FindNumbers(text)
+        If lstNumbersList.InvokeRequired Then
+            lstNumbersList.Invoke(New AddIteminList(AddressOf addNumbersToList), lstNumbersList, oVar)
+        Else
+            addNumbersToList(lstNumbersList, oVar)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Counts each match for the file and the search, and lists it unless removeDuplicate holds
+    ''' it back as already found.
+    ''' </summary>
+    Private Sub addNumbersToList(ByVal des_ctrl As Object, ByVal oVar As MatchCollection)
+        For Each oMatch As Match In oVar
+            AllNumbersList.Add(oMatch.Value)
+            If UniqueNumbersList.ContainsKey(oMatch.Value) Then
+                UniqueNumbersList(oMatch.Value) += 1
+                duplicateCounter += 1
+                AlldupNumbersCount += 1
+                If removeDuplicate Then
+                    dupNumbersCount_perFile += 1
+                    Continue For
+                End If
+            Else
+                UniqueNumbersList.Add(oMatch.Value, 1)
+                uniqueCounter += 1
+            End If
+            NumbersCount_perFile += 1
+            des_ctrl.Items.Add(New ListViewItem(New String() {(des_ctrl.Items.Count + 1).ToString, oMatch.Value}))
+        Next
+        lblTotalNumbers.Text = AllNumbersList.Count
+        lblDuplicateNumbers.Text = AlldupNumbersCount
+        lblUniqueNumbers.Text = uniqueCounter
+    End Sub
+
+    ''' <summary>
+    ''' Sets a list row's sub-item text from any thread.
+    ''' </summary>
+    Private Sub SetText(ByVal iControl As Object, ByVal temp As Object, ByVal text As String)
+        If iControl.InvokeRequired Then
+            iControl.Invoke(New SetControlText(AddressOf SetText), iControl, temp, text)
+        Else
+            temp.Text = text
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' "Unicode" for a UTF-16 (little-endian) file, "Default" for any other.
+    ''' </summary>
+    Private Function DetectEncoding(ByVal fileName As String) As String
+        Dim bom(1) As Byte
+        Using fs As New FileStream(fileName, FileMode.Open, FileAccess.Read)
+            If fs.Read(bom, 0, 2) = 2 AndAlso bom(0) = &HFF AndAlso bom(1) = &HFE Then Return "Unicode"
+        End Using
+        Return "Default"
+    End Function
+
+    ''' <summary>
+    ''' Whether the Office 2007 Compatibility Pack is installed (its uninstall key).
+    ''' </summary>
+    Private Function chkOfficeComp2007() As Boolean
+        Using key As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Uninstall\{90120000-0020-0409-0000-0000000FF1CE}")
+            Return key IsNot Nothing
+        End Using
+    End Function
+
+    Private Sub resetCounters()
+        WordP = ""
+        LineP = ""
+        PageP = ""
+        CharsSpP = ""
+        CharsP = ""
+        delWords = 0
+        delLines = 0
+        delPages = 0
+        delChars = 0
+        delCharsSp = 0
+        delAmount = 0
+    End Sub
+
+    ''' <summary>
+    ''' Closes, without saving, what the current file opened; the applications stay for the next file.
+    ''' </summary>
+    Private Sub releaseObjects()
+        Try
+            If oWord IsNot Nothing Then
+                Do While oWord.Documents.Count > 0
+                    oWord.Documents(1).Close(SaveChanges:=False)
+                Loop
+            End If
+            If oExcel IsNot Nothing Then
+                Do While oExcel.Workbooks.Count > 0
+                    oExcel.Workbooks(1).Close(SaveChanges:=False)
+                Loop
+            End If
+            If oPPT IsNot Nothing Then
+                Do While oPPT.Presentations.Count > 0
+                    oPPT.Presentations(1).Close()
+                Loop
+            End If
+            If oPub IsNot Nothing Then
+                Do While oPub.Documents.Count > 0
+                    oPub.Documents(1).Close()
+                Loop
+            End If
+            If oPDF IsNot Nothing Then
+                oPDF.Dispose()
+                oPDF = Nothing
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' False shows panelProcessing and locks the file and start controls; True undoes it.
+    ''' </summary>
+    Private Sub onOffPanelWhileProcessing(ByVal done As Boolean)
+        panelProcessing.Visible = Not done
+        btnAddFiles.Enabled = done
+        btnAddFolder.Enabled = done
+        btnClearFiles.Enabled = done
+        btnStart.Enabled = done
+        mnuMain.Enabled = done
+        ToolStrip2.Enabled = done
+    End Sub
+
+#End Region
 
 End Class

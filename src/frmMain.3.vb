@@ -173,4 +173,17 @@ Partial Public Class frmMain
             errChk = True
         End Try
     End Sub
+    ''' <summary>
+    ''' Searches the text of one slide or master (its shapes' text frames).
+    ''' </summary>
+    Private Sub countPowerPointFiles(ByVal oSlide As Object)
+        For Each oShape As Object In oSlide.Shapes
+            If oShape.HasTextFrame Then
+                If oShape.TextFrame.HasText Then WordP = WordP & " " & oShape.TextFrame.TextRange.Text
+            End If
+        Next
+        SetText(lstFiles, G_Lvi.SubItems(3), "Searching Slide...")
+        If WordP <> "" Then extractNumbers(WordP)
+        WordP = ""
+    End Sub
 End Class

@@ -122,4 +122,87 @@ Partial Public Class frmMain
     ''' </summary>
     Friend WithEvents My_BgWorker As System.ComponentModel.BackgroundWorker
 
+#Region "File list"
+    ''' <summary>
+    ''' The file name patterns that a file type box lists in its text, e.g. "Excel Files (XLS/XLSX/XLSM)".
+    ''' </summary>
+    Private Shared Function typePatterns(ByVal typeBox As CheckBox) As String()
+        Dim extensions As String = typeBox.Text.Substring(typeBox.Text.IndexOf("(") + 1).TrimEnd(")"c)
+        Return extensions.Split("/"c).Select(Function(ext) "*." & ext.ToLower).ToArray()
+    End Function
+
+    ''' <summary>
+    ''' The patterns of every supported file type.
+    ''' </summary>
+    Private Function supportedPatterns() As String()
+        Return {chkWordFiles, chkExcelFiles, chkPowerpointFiles, chkPublisherFiles, chkPDFFiles, chkTextFiles}.SelectMany(AddressOf typePatterns).ToArray()
+    End Function
+
+    Private Sub btnAddFiles_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnAddFiles.Click, tlsAddFiles.Click, mnuAddFiles.Click
+        OpenFileDialog1.FileName = ""
+        OpenFileDialog1.Filter = "Supported Files|" & String.Join(";", supportedPatterns()) & "|All Files|*.*"
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then addFilesToList(OpenFileDialog1.FileNames)
+    End Sub
+
+    ''' <summary>
+    ''' Lists each file not yet listed (name, path, numbers found, status), then starts the search
+    ''' when Auto Extract is checked.
+    ''' </summary>
+    Friend Sub addFilesToList(ByVal fileNames As IEnumerable(Of String))
+        Dim listed As New HashSet(Of String)(lstFiles.Items.Cast(Of ListViewItem).Select(Function(lvi) lvi.SubItems(1).Text))
+        For Each fileName As String In fileNames
+            If listed.Add(fileName) Then
+                Dim lvi As New ListViewItem(New String() {Path.GetFileName(fileName), fileName, "", ""})
+                Select Case Strings.Mid(Path.GetExtension(fileName), 1, 3).ToLower
+                    Case ".do", ".rt" : lvi.ImageIndex = 0
+                    Case ".xl" : lvi.ImageIndex = 1
+                    Case ".pp" : lvi.ImageIndex = 2
+                    Case ".pd" : lvi.ImageIndex = 4
+                    Case ".pu" : lvi.ImageIndex = 6
+                    Case Else : lvi.ImageIndex = 3
+                End Select
+                lstFiles.Items.Add(lvi)
+            End If
+        Next
+        lblFiles.Text = lstFiles.Items.Count
+        If chkAuto.Checked Then btnStart_Click(Nothing, Nothing)
+    End Sub
+#End Region
+
+#Region "Search"
+    Private Sub btnStart_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnStart.Click, tlsExtract.Click, mnuStartCounting.Click
+        If lstFiles.Items.Count = 0 Then
+            MsgBox("Please add files to search first.", MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
+        stopPro = False
+        clearNumbers()
+        For Each lvi As ListViewItem In lstFiles.Items
+            lvi.SubItems(2).Text = ""
+            lvi.SubItems(3).Text = ""
+        Next
+        onOffPanelWhileProcessing(False)
+        initiateAnalyzingFiles()
+    End Sub
+
+    Private Sub cmdStop_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdStop.Click
+        stopPro = True
+    End Sub
+
+    ''' <summary>
+    ''' Empties the phone number list, the numbers kept and the status-bar counts.
+    ''' </summary>
+    Private Sub clearNumbers()
+        lstNumbersList.Items.Clear()
+        AllNumbersList = New List(Of String)
+        UniqueNumbersList = New Dictionary(Of String, Integer)
+        AlldupNumbersCount = 0
+        duplicateCounter = 0
+        uniqueCounter = 0
+        lblTotalNumbers.Text = "0"
+        lblDuplicateNumbers.Text = "0"
+        lblUniqueNumbers.Text = "0"
+    End Sub
+#End Region
+
 End Class

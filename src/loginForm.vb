@@ -1,0 +1,3 @@
+Public Class loginForm
+    Inherits System.Windows.Forms.Form
+End Class
