@@ -167,6 +167,78 @@ Partial Public Class frmMain
         lblFiles.Text = lstFiles.Items.Count
         If chkAuto.Checked Then btnStart_Click(Nothing, Nothing)
     End Sub
+
+    Private Sub btnAddFolder_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnAddFolder.Click, tlsAddFolders.Click, mnuAddFolders.Click
+        If FolderBrowserDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+        If chkShowSer.Checked Then
+            lblSelectedDir.Text = FolderBrowserDialog1.SelectedPath
+            panelSearchDir.Visible = True
+            panelSearchDir.BringToFront()
+        Else
+            addFolderToList(FolderBrowserDialog1.SelectedPath, supportedPatterns(), SearchOption.AllDirectories)
+        End If
+    End Sub
+
+    Private Sub btnChangeFolder_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnChangeFolder.Click
+        If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then lblSelectedDir.Text = FolderBrowserDialog1.SelectedPath
+    End Sub
+
+    Private Sub chkLoadOnly_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkLoadOnly.CheckedChanged
+        cmbLoadOnly.Enabled = chkLoadOnly.Checked
+    End Sub
+
+    ''' <summary>
+    ''' Loads the files of lblSelectedDir that the panel's options choose.
+    ''' </summary>
+    Private Sub btnLoadFiles_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnLoadFiles.Click
+        Dim patterns As String()
+        If chkLoadOnly.Checked Then
+            patterns = {cmbLoadOnly.Text}
+        ElseIf chkAllFilesSerOn.Checked Then
+            patterns = supportedPatterns()
+        Else
+            patterns = {chkWordFiles, chkExcelFiles, chkPowerpointFiles, chkPublisherFiles, chkPDFFiles, chkTextFiles}.Where(Function(box) box.Checked).SelectMany(AddressOf typePatterns).ToArray()
+        End If
+        panelSearchDir.Visible = False
+        addFolderToList(lblSelectedDir.Text, patterns, If(optAllDirectories.Checked, SearchOption.AllDirectories, SearchOption.TopDirectoryOnly))
+    End Sub
+
+    Private Sub btnCancelSer_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnCancelSer.Click
+        panelSearchDir.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' Lists the folder's files that match any of the patterns, or says that none does.
+    ''' </summary>
+    Friend Sub addFolderToList(ByVal folder As String, ByVal patterns As String(), ByVal searchIn As SearchOption)
+        Dim fileNames As List(Of String) = patterns.SelectMany(Function(pattern) Directory.GetFiles(folder, pattern, searchIn)).Distinct().OrderBy(Function(f) f).ToList()
+        If fileNames.Count = 0 Then
+            MsgBox("No files of the chosen types were found in this folder.", MsgBoxStyle.Information)
+            Exit Sub
+        End If
+        addFilesToList(fileNames)
+    End Sub
+
+    Private Sub lstFiles_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles lstFiles.KeyDown
+        ' The file list stays as it is while a search runs through it.
+        If e.KeyCode = Keys.Delete AndAlso btnClearFiles.Enabled Then removeSelectedFiles()
+    End Sub
+
+    Private Sub mnuRemove_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuRemove.Click
+        removeSelectedFiles()
+    End Sub
+
+    Private Sub removeSelectedFiles()
+        For Each lvi As ListViewItem In lstFiles.SelectedItems.Cast(Of ListViewItem).ToList()
+            lvi.Remove()
+        Next
+        lblFiles.Text = lstFiles.Items.Count
+    End Sub
+
+    Private Sub btnClearFiles_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnClearFiles.Click, tlsClearFiles.Click, mnuEmpty.Click
+        lstFiles.Items.Clear()
+        lblFiles.Text = lstFiles.Items.Count
+    End Sub
 #End Region
 
 #Region "Search"
