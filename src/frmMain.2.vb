@@ -349,7 +349,7 @@ fcfa:
 
     ''' <summary>
     ''' Counts each match for the file and the search, and lists it unless removeDuplicate holds
-    ''' it back as already found.
+    ''' it back as already found; the filter may hold it back too.
     ''' </summary>
     Private Sub addNumbersToList(ByVal des_ctrl As Object, ByVal oVar As MatchCollection)
         For Each oMatch As Match In oVar
@@ -367,7 +367,7 @@ fcfa:
                 uniqueCounter += 1
             End If
             NumbersCount_perFile += 1
-            des_ctrl.Items.Add(New ListViewItem(New String() {(des_ctrl.Items.Count + 1).ToString, oMatch.Value}))
+            listNumber(oMatch.Value)
         Next
         lblTotalNumbers.Text = AllNumbersList.Count
         lblDuplicateNumbers.Text = AlldupNumbersCount

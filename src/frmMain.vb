@@ -123,6 +123,10 @@ Partial Public Class frmMain
     Friend WithEvents My_BgWorker As System.ComponentModel.BackgroundWorker
 
 #Region "File list"
+    Private Sub frmMain_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        clearNumbers()
+    End Sub
+
     ''' <summary>
     ''' The file name patterns that a file type box lists in its text, e.g. "Excel Files (XLS/XLSX/XLSM)".
     ''' </summary>
@@ -265,7 +269,6 @@ Partial Public Class frmMain
     ''' Empties the phone number list, the numbers kept and the status-bar counts.
     ''' </summary>
     Private Sub clearNumbers()
-        lstNumbersList.Items.Clear()
         AllNumbersList = New List(Of String)
         UniqueNumbersList = New Dictionary(Of String, Integer)
         AlldupNumbersCount = 0
@@ -274,7 +277,119 @@ Partial Public Class frmMain
         lblTotalNumbers.Text = "0"
         lblDuplicateNumbers.Text = "0"
         lblUniqueNumbers.Text = "0"
+        showNumbers()
     End Sub
+#End Region
+
+#Region "Phone number list"
+    Private Sub Save_button_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Save_button.Click, tlsSaveEmails.Click, mnuSaveReport.Click, mnuPreviewReport.Click
+        If lstNumbersList.Items.Count = 0 Then
+            MsgBox("There are no phone numbers to save.", MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
+        panelSave.Visible = True
+        panelSave.BringToFront()
+    End Sub
+
+    Private Sub btnSaveEmails_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSaveEmails.Click
+        SaveFileDialog1.FileName = ""
+        SaveFileDialog1.Filter = If(csv_radio.Checked, "CSV File (*.csv)|*.csv", "Text File (*.txt)|*.txt")
+        If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
+            saveNumbers(SaveFileDialog1.FileName)
+            panelSave.Visible = False
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Writes the listed numbers joined by commas, tabs or line breaks, as the save panel chooses.
+    ''' </summary>
+    Friend Sub saveNumbers(ByVal fileName As String)
+        Dim separator As String = If(csv_radio.Checked, ",", If(tdv_radio.Checked, vbTab, vbCrLf))
+        File.WriteAllText(fileName, String.Join(separator, lstNumbersList.Items.Cast(Of ListViewItem).Select(Function(lvi) lvi.SubItems(1).Text)))
+    End Sub
+
+    Private Sub btnCancelSave_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnCancelSave.Click, btnHideSave.Click
+        panelSave.Visible = False
+    End Sub
+
+    Private Sub btnClearEmails_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnClearEmails.Click, mnuSaveOption.Click
+        clearNumbers()
+    End Sub
+
+    Private Sub mnuRemoveDuplicates_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuRemoveDuplicates.Click
+        AllNumbersList = UniqueNumbersList.Keys.ToList()
+        AlldupNumbersCount = 0
+        lblTotalNumbers.Text = AllNumbersList.Count
+        lblDuplicateNumbers.Text = AlldupNumbersCount
+        showNumbers()
+    End Sub
+
+    Private Sub filter_button_Click(ByVal sender As Object, ByVal e As EventArgs) Handles filter_button.Click, tlsFilterEmails.Click, mnuReportOption.Click
+        Using filter As New frmFilter
+            If filter.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
+        End Using
+        showNumbers()
+        RemoveFilterMenu.Enabled = FilterVariables.FilterApply
+    End Sub
+
+    Private Sub RemoveFilterMenu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles RemoveFilterMenu.Click
+        FilterVariables.FilterApply = False
+        For Each values As List(Of String) In {FilterVariables.rem_startwith, FilterVariables.rem_endwith, FilterVariables.rem_stringwithin, FilterVariables.rem_digitcounts, FilterVariables.keep_startwith, FilterVariables.keep_endwith, FilterVariables.keep_stringwithin, FilterVariables.keep_digitcounts}
+            values.Clear()
+        Next
+        FilterVariables.rem_istartwith = ""
+        FilterVariables.rem_iendwith = ""
+        FilterVariables.rem_istringwithin = ""
+        FilterVariables.rem_idigitcounts = ""
+        FilterVariables.keep_istartwith = ""
+        FilterVariables.keep_iendwith = ""
+        FilterVariables.keep_istringwithin = ""
+        FilterVariables.keep_idigitcounts = ""
+        showNumbers()
+        RemoveFilterMenu.Enabled = False
+    End Sub
+
+    ''' <summary>
+    ''' Redraws lstNumbersList from the numbers found, through the filter.
+    ''' </summary>
+    Private Sub showNumbers()
+        lstNumbersList.Items.Clear()
+        filterCount = 0
+        lblFilterCounter.Text = filterCount
+        For Each number As String In If(removeDuplicate, UniqueNumbersList.Keys, CType(AllNumbersList, IEnumerable(Of String)))
+            listNumber(number)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Lists a number, or counts it on lblFilterCounter where the filter holds it back.
+    ''' </summary>
+    Private Sub listNumber(ByVal number As String)
+        If isFilteredOut(number) Then
+            filterCount += 1
+            lblFilterCounter.Text = filterCount
+        Else
+            lstNumbersList.Items.Add(New ListViewItem(New String() {(lstNumbersList.Items.Count + 1).ToString, number}))
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Whether the filter holds a number back: it matches a remove rule, or keep rules exist and
+    ''' it matches none of them.
+    ''' </summary>
+    Private Shared Function isFilteredOut(ByVal number As String) As Boolean
+        If Not FilterVariables.FilterApply Then Return False
+        If matchesRules(number, FilterVariables.rem_startwith, FilterVariables.rem_endwith, FilterVariables.rem_stringwithin, FilterVariables.rem_digitcounts) Then Return True
+        Dim keepRules As Boolean = {FilterVariables.keep_startwith, FilterVariables.keep_endwith, FilterVariables.keep_stringwithin, FilterVariables.keep_digitcounts}.Any(Function(values) values.Count > 0)
+        Return keepRules AndAlso Not matchesRules(number, FilterVariables.keep_startwith, FilterVariables.keep_endwith, FilterVariables.keep_stringwithin, FilterVariables.keep_digitcounts)
+    End Function
+
+    Private Shared Function matchesRules(ByVal number As String, ByVal startWith As List(Of String), ByVal endWith As List(Of String), ByVal within As List(Of String), ByVal digitCounts As List(Of String)) As Boolean
+        Return startWith.Any(Function(value) number.StartsWith(value)) OrElse
+            endWith.Any(Function(value) number.EndsWith(value)) OrElse
+            within.Any(Function(value) number.Contains(value)) OrElse
+            digitCounts.Contains(number.Count(AddressOf Char.IsDigit).ToString)
+    End Function
 #End Region
 
 End Class

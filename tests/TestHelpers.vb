@@ -21,19 +21,16 @@ Friend Module TestHelpers
     End Function
 
     ''' <summary>
-    ''' Runs action, answers the first message box it shows with its first button, and gives that
-    ''' box's text ("" if none showed).
+    ''' Runs action; when it shows a modal form of the type named, passes that form to answer.
     ''' </summary>
-    Friend Function MessageOf(ByVal action As Action) As String
-        Dim text As String = ""
+    Friend Sub Answer(ByVal action As Action, ByVal typeName As String, ByVal answer As Action(Of Form))
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick,
             Sub()
-                Dim box As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.GetType().Name = "MessageBoxForm")
-                If box Is Nothing Then Return
+                Dim shown As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.GetType().Name = typeName)
+                If shown Is Nothing Then Return
                 timer.Stop()
-                text = CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
-                box.Controls.OfType(Of Button).First().PerformClick()
+                answer(shown)
             End Sub
         timer.Start()
         Try
@@ -42,6 +39,19 @@ Friend Module TestHelpers
             timer.Stop()
             timer.Dispose()
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Runs action, answers the message box it shows with its first button, and gives that box's
+    ''' text ("" if none showed).
+    ''' </summary>
+    Friend Function MessageOf(ByVal action As Action) As String
+        Dim text As String = ""
+        Answer(action, "MessageBoxForm",
+               Sub(box)
+                   text = CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
+                   box.Controls.OfType(Of Button).First().PerformClick()
+               End Sub)
         Return text
     End Function
 
@@ -53,6 +63,15 @@ Friend Module TestHelpers
         Directory.CreateDirectory(folder)
         Return folder
     End Function
+
+    ''' <summary>
+    ''' A text file holding text, added and searched with Auto Extract.
+    ''' </summary>
+    Friend Sub SearchText(ByVal form As PhoneNumberFilesExt.frmMain, ByVal text As String)
+        Dim file As String = Path.Combine(NewFolder(), "numbers.txt")
+        IO.File.WriteAllText(file, text)
+        form.addFilesToList({file})
+    End Sub
 
     Friend Function RowTexts(ByVal list As ListView, ByVal column As Integer) As String()
         Return list.Items.Cast(Of ListViewItem).Select(Function(lvi) lvi.SubItems(column).Text).ToArray()
