@@ -36,4 +36,43 @@ Partial Public Class frmMain
 
 #End Region
 
+#Region "Activation"
+
+    Private Sub tlsActivate_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tlsActivate.Click, mnuRegister.Click
+        frmLogIn = New loginForm
+        Using frmLogIn
+            If frmLogIn.ShowDialog(Me) = DialogResult.OK Then registerLicence(frmLogIn.txtEmail.Text, frmLogIn.txtKey.Text)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Asks the licence server (My.Settings.LicenceServer) to accept the key; registers the
+    ''' program only when it does, and shows its refusal otherwise.
+    ''' </summary>
+    Friend Sub registerLicence(ByVal email As String, ByVal key As String)
+        panelOtp.Visible = True
+        panelOtp.BringToFront()
+        Application.DoEvents()
+        Dim answer As String
+        Try
+            Using client As New System.Net.WebClient
+                answer = client.UploadString(My.Settings.LicenceServer, "email=" & Uri.EscapeDataString(email) & "&key=" & Uri.EscapeDataString(key))
+            End Using
+            Button_unregister.Enabled = True
+        Catch ex As System.Net.WebException
+            answer = ex.Message
+            If ex.Response IsNot Nothing Then
+                Using reader As New StreamReader(ex.Response.GetResponseStream())
+                    answer = reader.ReadToEnd()
+                End Using
+            End If
+            answer = "Activation failed: " & answer
+        Finally
+            panelOtp.Visible = False
+        End Try
+        MsgBox(answer, If(Button_unregister.Enabled, MsgBoxStyle.Information, MsgBoxStyle.Exclamation))
+    End Sub
+
+#End Region
+
 End Class

@@ -392,4 +392,27 @@ Partial Public Class frmMain
     End Function
 #End Region
 
+#Region "Window"
+    Private Sub mnuExit_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuExit.Click, lblClose.Click
+        panelExit.Visible = True
+        panelExit.BringToFront()
+    End Sub
+
+    Private Sub Button12_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button12.Click
+        Me.Close()
+    End Sub
+
+    Private Sub btnExitCancel_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnExitCancel.Click
+        panelExit.Visible = False
+    End Sub
+
+    Private Sub lblMinimize_Click(ByVal sender As Object, ByVal e As EventArgs) Handles lblMinimize.Click
+        Me.WindowState = FormWindowState.Minimized
+    End Sub
+
+    Private Sub AboutToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles AboutToolStripMenuItem.Click
+        MsgBox(My.Application.Info.Title & vbCrLf & "Version " & My.Application.Info.Version.ToString, MsgBoxStyle.Information, "About")
+    End Sub
+#End Region
+
 End Class
