@@ -246,46 +246,36 @@ fcfa:
 
     Private Sub countWordFiles()
         ' The body, then the parts that the "Text" tab's options choose.
-        Dim oPart As Object
         With oWord.ActiveDocument
             WordP = .Content.Text
-            If chkComment.Checked = True Then
-                For Each oPart In .Comments
-                    WordP = WordP & " " & oPart.Range.Text
-                Next
-            End If
-            If chkFootNote.Checked = True Then
-                For Each oPart In .Footnotes
-                    WordP = WordP & " " & oPart.Range.Text
-                Next
-            End If
-            If chkEndNote.Checked = True Then
-                For Each oPart In .Endnotes
-                    WordP = WordP & " " & oPart.Range.Text
-                Next
-            End If
+            If chkComment.Checked = True Then WordP = WordP & rangesText(.Comments)
+            If chkFootNote.Checked = True Then WordP = WordP & rangesText(.Footnotes)
+            If chkEndNote.Checked = True Then WordP = WordP & rangesText(.Endnotes)
             If chkTextFrame.Checked = True Then
-                For Each oPart In .Shapes
-                    If oPart.TextFrame.HasText Then WordP = WordP & " " & oPart.TextFrame.TextRange.Text
+                For Each oShape As Object In .Shapes
+                    If oShape.TextFrame.HasText Then WordP = WordP & " " & oShape.TextFrame.TextRange.Text
                 Next
             End If
             For Each oSection As Object In .Sections
-                If chkHeader.Checked = True Then
-                    For Each oPart In oSection.Headers
-                        WordP = WordP & " " & oPart.Range.Text
-                    Next
-                End If
-                If chkFooter.Checked = True Then
-                    For Each oPart In oSection.Footers
-                        WordP = WordP & " " & oPart.Range.Text
-                    Next
-                End If
+                If chkHeader.Checked = True Then WordP = WordP & rangesText(oSection.Headers)
+                If chkFooter.Checked = True Then WordP = WordP & rangesText(oSection.Footers)
             Next
         End With
         SetText(lstFiles, G_Lvi.SubItems(3), "Searching Document...")
         If WordP <> "" Then extractNumbers(WordP)
         WordP = ""
     End Sub
+
+    ''' <summary>
+    ''' The text of each item's range in a Word collection (comments, notes, headers, footers).
+    ''' </summary>
+    Private Function rangesText(ByVal oParts As Object) As String
+        Dim text As String = ""
+        For Each oPart As Object In oParts
+            text = text & " " & oPart.Range.Text
+        Next
+        Return text
+    End Function
 
     Private Sub openAndCountPdfFiles()
         resetCounters()
