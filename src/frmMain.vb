@@ -136,10 +136,11 @@ Partial Public Class frmMain
     End Function
 
     ''' <summary>
-    ''' The patterns of every supported file type.
+    ''' The patterns of every supported file type, or of the checked type boxes only.
     ''' </summary>
-    Private Function supportedPatterns() As String()
-        Return {chkWordFiles, chkExcelFiles, chkPowerpointFiles, chkPublisherFiles, chkPDFFiles, chkTextFiles}.SelectMany(AddressOf typePatterns).ToArray()
+    Private Function supportedPatterns(Optional ByVal checkedOnly As Boolean = False) As String()
+        Dim typeBoxes As CheckBox() = {chkWordFiles, chkExcelFiles, chkPowerpointFiles, chkPublisherFiles, chkPDFFiles, chkTextFiles}
+        Return typeBoxes.Where(Function(box) box.Checked OrElse Not checkedOnly).SelectMany(AddressOf typePatterns).ToArray()
     End Function
 
     Private Sub btnAddFiles_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnAddFiles.Click, tlsAddFiles.Click, mnuAddFiles.Click
@@ -198,10 +199,8 @@ Partial Public Class frmMain
         Dim patterns As String()
         If chkLoadOnly.Checked Then
             patterns = {cmbLoadOnly.Text}
-        ElseIf chkAllFilesSerOn.Checked Then
-            patterns = supportedPatterns()
         Else
-            patterns = {chkWordFiles, chkExcelFiles, chkPowerpointFiles, chkPublisherFiles, chkPDFFiles, chkTextFiles}.Where(Function(box) box.Checked).SelectMany(AddressOf typePatterns).ToArray()
+            patterns = supportedPatterns(checkedOnly:=Not chkAllFilesSerOn.Checked)
         End If
         panelSearchDir.Visible = False
         addFolderToList(lblSelectedDir.Text, patterns, If(optAllDirectories.Checked, SearchOption.AllDirectories, SearchOption.TopDirectoryOnly))
