@@ -14,22 +14,27 @@ Public Class frmFilter
     End Sub
 
     Private Sub btnApply_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnApply.Click
-        applyFilter()
+        setFilter(txtRemStartWith.Text, txtRemEndWith.Text, txtRemContain.Text, txtRemDigitCount.Text,
+                  txtKeepStartWith.Text, txtKeepEndWith.Text, txtKeepContain.Text, txtKeepDigitCount.Text)
         DialogResult = DialogResult.OK
     End Sub
 
     ''' <summary>
-    ''' Keeps the typed texts and their comma-separated values; the filter applies while any value is set.
+    ''' Keeps the typed texts and their comma-separated values; the filter applies while any value
+    ''' is set, so with no texts it is cleared.
     ''' </summary>
-    Friend Sub applyFilter()
-        FilterVariables.rem_istartwith = txtRemStartWith.Text
-        FilterVariables.rem_iendwith = txtRemEndWith.Text
-        FilterVariables.rem_istringwithin = txtRemContain.Text
-        FilterVariables.rem_idigitcounts = txtRemDigitCount.Text
-        FilterVariables.keep_istartwith = txtKeepStartWith.Text
-        FilterVariables.keep_iendwith = txtKeepEndWith.Text
-        FilterVariables.keep_istringwithin = txtKeepContain.Text
-        FilterVariables.keep_idigitcounts = txtKeepDigitCount.Text
+    Friend Shared Sub setFilter(Optional ByVal remStartWith As String = "", Optional ByVal remEndWith As String = "",
+                                Optional ByVal remContain As String = "", Optional ByVal remDigitCount As String = "",
+                                Optional ByVal keepStartWith As String = "", Optional ByVal keepEndWith As String = "",
+                                Optional ByVal keepContain As String = "", Optional ByVal keepDigitCount As String = "")
+        FilterVariables.rem_istartwith = remStartWith
+        FilterVariables.rem_iendwith = remEndWith
+        FilterVariables.rem_istringwithin = remContain
+        FilterVariables.rem_idigitcounts = remDigitCount
+        FilterVariables.keep_istartwith = keepStartWith
+        FilterVariables.keep_iendwith = keepEndWith
+        FilterVariables.keep_istringwithin = keepContain
+        FilterVariables.keep_idigitcounts = keepDigitCount
         setValues(FilterVariables.rem_startwith, FilterVariables.rem_istartwith)
         setValues(FilterVariables.rem_endwith, FilterVariables.rem_iendwith)
         setValues(FilterVariables.rem_stringwithin, FilterVariables.rem_istringwithin)

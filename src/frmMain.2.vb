@@ -359,6 +359,13 @@ fcfa:
             NumbersCount_perFile += 1
             listNumber(oMatch.Value)
         Next
+        showCounts()
+    End Sub
+
+    ''' <summary>
+    ''' Shows the search's total, duplicate and unique counts on the status bar.
+    ''' </summary>
+    Private Sub showCounts()
         lblTotalNumbers.Text = AllNumbersList.Count
         lblDuplicateNumbers.Text = AlldupNumbersCount
         lblUniqueNumbers.Text = uniqueCounter

@@ -273,9 +273,7 @@ Partial Public Class frmMain
         AlldupNumbersCount = 0
         duplicateCounter = 0
         uniqueCounter = 0
-        lblTotalNumbers.Text = "0"
-        lblDuplicateNumbers.Text = "0"
-        lblUniqueNumbers.Text = "0"
+        showCounts()
         showNumbers()
     End Sub
 #End Region
@@ -318,8 +316,7 @@ Partial Public Class frmMain
     Private Sub mnuRemoveDuplicates_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuRemoveDuplicates.Click
         AllNumbersList = UniqueNumbersList.Keys.ToList()
         AlldupNumbersCount = 0
-        lblTotalNumbers.Text = AllNumbersList.Count
-        lblDuplicateNumbers.Text = AlldupNumbersCount
+        showCounts()
         showNumbers()
     End Sub
 
@@ -332,18 +329,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub RemoveFilterMenu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles RemoveFilterMenu.Click
-        FilterVariables.FilterApply = False
-        For Each values As List(Of String) In {FilterVariables.rem_startwith, FilterVariables.rem_endwith, FilterVariables.rem_stringwithin, FilterVariables.rem_digitcounts, FilterVariables.keep_startwith, FilterVariables.keep_endwith, FilterVariables.keep_stringwithin, FilterVariables.keep_digitcounts}
-            values.Clear()
-        Next
-        FilterVariables.rem_istartwith = ""
-        FilterVariables.rem_iendwith = ""
-        FilterVariables.rem_istringwithin = ""
-        FilterVariables.rem_idigitcounts = ""
-        FilterVariables.keep_istartwith = ""
-        FilterVariables.keep_iendwith = ""
-        FilterVariables.keep_istringwithin = ""
-        FilterVariables.keep_idigitcounts = ""
+        frmFilter.setFilter()
         showNumbers()
         RemoveFilterMenu.Enabled = False
     End Sub
