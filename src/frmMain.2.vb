@@ -454,6 +454,7 @@ fcfa:
     ''' </summary>
     Private Sub onOffPanelWhileProcessing(ByVal done As Boolean)
         panelProcessing.Visible = Not done
+        panelProcessing.BringToFront()
         btnAddFiles.Enabled = done
         btnAddFolder.Enabled = done
         btnClearFiles.Enabled = done

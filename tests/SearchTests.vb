@@ -65,10 +65,19 @@ Public Class SearchTests
             File.WriteAllText(f, "555-123-4567")
         Next
         Using form = ShownMain()
-            AddHandler form.lblStatusPro.TextChanged, Sub() form.cmdStop.PerformClick()
+            ' Without a window manager Mono leaves the window smaller than designed, with no room for the file buttons.
+            form.ClientSize = New Drawing.Size(1192, 729)
+            Dim atStop As Control = Nothing
+            AddHandler form.lblStatusPro.TextChanged,
+                Sub()
+                    atStop = form.panelFiles.GetChildAtPoint(form.cmdStop.Location)
+                    form.cmdStop.PerformClick()
+                End Sub
             form.addFilesToList(files)
+            Assert.Same(form.panelProcessing, atStop)
             Assert.Equal({"Done...", ""}, RowTexts(form.lstFiles, 3))
             Assert.False(form.panelProcessing.Visible)
+            Assert.True(Find(Of Button)(form, "btnStart").Enabled)
         End Using
     End Sub
 
