@@ -1,6 +1,7 @@
 ' Stand-in for Microsoft Excel's automation object (CreateObject("Excel.Application")), for machines
-' where Office is not installed. It reads the workbook's cells for real: an .xlsx/.xlsm from its XML
-' parts, any other file (.xls) as text on one sheet. Not Microsoft's code.
+' where Office is not installed. It reads the workbook's cells and the text of the shapes on its
+' sheets for real: an .xlsx/.xlsm from its XML parts, any other file (.xls) as text on one sheet. Not
+' Microsoft's code.
 
 <ProgId("Excel.Application")>
 Public Class ExcelApplication
@@ -61,14 +62,29 @@ Public Class ExcelWorkbook
         If package.ContainsKey("xl/sharedStrings.xml") Then
             sharedStrings = package("xl/sharedStrings.xml").Root.Elements(S + "si").Select(Function(si) String.Concat(si.Descendants(S + "t").Select(Function(t) t.Value))).ToList()
         End If
-        Dim relations = package("xl/_rels/workbook.xml.rels").Root.Elements()
         For Each sheet In package("xl/workbook.xml").Root.Descendants(S + "sheet")
-            Dim target As String = relations.First(Function(rel) rel.Attribute("Id").Value = sheet.Attribute(R + "id").Value).Attribute("Target").Value
-            Dim partName As String = If(target.StartsWith("/"), target.Substring(1), "xl/" & target)
-            Dim rows = package(partName).Descendants(S + "row").Select(Function(row) RowText(row, sharedStrings))
-            Sheets.Add(New ExcelSheet(sheet.Attribute("name").Value, rows))
+            Dim partName As String = PartTarget(package, "xl/workbook.xml", sheet.Attribute(R + "id").Value)
+            Dim part As XDocument = package(partName)
+            Dim rows = part.Descendants(S + "row").Select(Function(row) RowText(row, sharedStrings))
+            Dim xlSheet As New ExcelSheet(sheet.Attribute("name").Value, rows, part.Root.Name.LocalName = "chartsheet")
+            Dim drawing As XElement = part.Root.Element(S + "drawing")
+            If drawing IsNot Nothing Then
+                For Each shape In package(PartTarget(package, partName, drawing.Attribute(R + "id").Value)).Descendants(XDR + "sp")
+                    xlSheet.Shapes.Add(New ExcelShape(shape))
+                Next
+            End If
+            Sheets.Add(xlSheet)
         Next
     End Sub
+
+    ''' <summary>
+    ''' The name of the part that the relationship id of part source points to.
+    ''' </summary>
+    Private Shared Function PartTarget(ByVal package As Dictionary(Of String, XDocument), ByVal source As String, ByVal id As String) As String
+        Dim rels As String = source.Insert(source.LastIndexOf("/"c) + 1, "_rels/") & ".rels"
+        Dim target As String = package(rels).Root.Elements().First(Function(rel) rel.Attribute("Id").Value = id).Attribute("Target").Value
+        Return New Uri(New Uri("http://part/" & source), target).AbsolutePath.Substring(1)
+    End Function
 
     ''' <summary>
     ''' A row's cells joined by tabs, each in the column its reference (A1, C7) names.
@@ -101,18 +117,36 @@ End Class
 
 Public Class ExcelSheet
     Private ReadOnly rows As List(Of String)
+    Private ReadOnly chart As Boolean
     Public ReadOnly Property Name As String
-    Public ReadOnly Property Shapes As New List(Of Part)
+    Public ReadOnly Property Shapes As New List(Of ExcelShape)
 
-    Friend Sub New(ByVal name As String, ByVal rows As IEnumerable(Of String))
+    Friend Sub New(ByVal name As String, ByVal rows As IEnumerable(Of String), Optional ByVal chart As Boolean = False)
         Me.Name = name
         Me.rows = rows.ToList()
+        Me.chart = chart
     End Sub
 
     ''' <summary>
-    ''' Writes the sheet as Unicode text, tab-delimited, as Excel's FileFormat 42 (xlUnicodeText) does.
+    ''' Writes the sheet as Unicode text, tab-delimited, as Excel's FileFormat 42 (xlUnicodeText) does;
+    ''' a chart sheet, which has no cells, can't be saved as text.
     ''' </summary>
     Public Sub SaveAs(ByVal Filename As String, Optional ByVal FileFormat As Object = Nothing, Optional ByVal CreateBackup As Object = Nothing)
+        If chart Then Throw New InvalidOperationException("A chart sheet can't be saved as text.")
         File.WriteAllLines(Filename, rows, System.Text.Encoding.Unicode)
+    End Sub
+End Class
+
+''' <summary>
+''' A shape drawn on a sheet, with its text: a text box (type 17) or another shape (type 1).
+''' </summary>
+Public Class ExcelShape
+    Inherits Part
+
+    Public ReadOnly Property Type As Integer
+
+    Friend Sub New(ByVal shape As XElement)
+        MyBase.New(ParagraphText(shape, A))
+        Type = If(CStr(shape.Descendants(XDR + "cNvSpPr").FirstOrDefault()?.Attribute("txBox")) = "1", 17, 1)
     End Sub
 End Class

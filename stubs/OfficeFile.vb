@@ -75,6 +75,12 @@ Public Class Part
         End Get
     End Property
 
+    Public ReadOnly Property Characters As Part
+        Get
+            Return Me
+        End Get
+    End Property
+
     Public ReadOnly Property HasTextFrame As Boolean
         Get
             Return True
@@ -101,6 +107,7 @@ Friend Module OfficeText
     Friend ReadOnly P As XNamespace = "http://schemas.openxmlformats.org/presentationml/2006/main"
     Friend ReadOnly S As XNamespace = "http://schemas.openxmlformats.org/spreadsheetml/2006/main"
     Friend ReadOnly R As XNamespace = "http://schemas.openxmlformats.org/officeDocument/2006/relationships"
+    Friend ReadOnly XDR As XNamespace = "http://schemas.openxmlformats.org/drawingml/2006/spreadsheetDrawing"
 
     ''' <summary>
     ''' Whether the file is an Office Open XML package (by its extension).
