@@ -106,12 +106,12 @@ Partial Public Class frmMain
             Else
                 If chkExcelComp = False And officeVersion <= 11 Then
                     ' Five characters means a dot plus four letters, e.g. ".docx". With Office 11
-                    ' or older and no compatibility pack, such files are skipped. Continue For
-                    ' also skips the status and colour handling at fcfa, so the row keeps this
-                    ' message.
+                    ' or older and no compatibility pack, such files are skipped. Like a file that
+                    ' can't be read, the row keeps this message and is marked at fcfa.
                     If chkExt.Length = 5 And chkExt <> ".html" Then
                         lvi.SubItems(3).Text = "Office Compatibility Pack for 2007 is NOT Installed..."
-                        Continue For
+                        errChk = True
+                        GoTo fcfa
                     End If
                 End If
                 Try
@@ -240,6 +240,7 @@ fcfa:
             Call SetText(lstFiles, G_Lvi.SubItems(3), ex.Message)
             ' errChk is read by the loop in initiateAnalyzingFiles to mark the row as failed.
             errChk = True
+            releaseObjects()
         End Try
 
     End Sub
@@ -291,6 +292,7 @@ fcfa:
         Catch ex As Exception
             SetText(lstFiles, G_Lvi.SubItems(3), ex.Message)
             errChk = True
+            releaseObjects()
         End Try
     End Sub
 
@@ -314,6 +316,7 @@ fcfa:
         Catch ex As Exception
             SetText(lstFiles, G_Lvi.SubItems(3), ex.Message)
             errChk = True
+            releaseObjects()
         End Try
     End Sub
 

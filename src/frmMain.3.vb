@@ -34,6 +34,7 @@ Partial Public Class frmMain
             ' failed.
             SetText(lstFiles, G_Lvi.SubItems(3), ex.Message) ' error message
             errChk = True
+            releaseObjects()
             Thread.CurrentThread.CurrentCulture = thread_culture ' must reverse, DO NOT DELETE
         End Try
     End Sub
@@ -48,6 +49,7 @@ Partial Public Class frmMain
         Dim strXLS As String
         Dim strFName As String
         Dim intSheets As Integer
+        Dim strError As String = ""
         '----------'
         StrPath = Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData)
         strTemp1 = StrPath & "\temp1.txt"
@@ -87,10 +89,13 @@ Partial Public Class frmMain
                 oExcel.Sheets(s).SaveAs(Filename:=strTemp1, FileFormat:=42, CreateBackup:=False)
                 '------------------------------------------------------'
             Catch ex As Exception
+                ' A sheet that can't be saved as text, such as a chart sheet, has no export to read
+                ' below; its error is shown for the file once every sheet has been searched.
+                strError = ex.Message
             End Try
             '-------------------------------------------------'
             If chkTextFrame.Checked = True Then
-                For Each oShape In oExcel.ActiveSheet.Shapes
+                For Each oShape In oExcel.Sheets(s).Shapes
                     If (oShape.Type = 1) Or (oShape.Type = 17) Then WordP = WordP & " " & oShape.TextFrame.Characters.Text
                     If oShape.Type = 24 Then
                         For i = 1 To oShape.GroupItems.Count
@@ -105,23 +110,28 @@ Partial Public Class frmMain
                 Next
             End If
             '-------------------------------------------------'
-            Dim fs1 As FileStream
-            ' If the export above failed, this open throws. The error reaches the Catch in
-            ' openExcelFiles, which reports it for the whole file.
-            fs1 = New FileStream(strXLS, FileMode.Open, FileAccess.Read)
-            Dim sr1 As StreamReader
-            sr1 = New StreamReader(fs1)
-            WordP = WordP & " " & sr1.ReadToEnd
-            sr1.Close()
-            fs1.Close()
-            fs1 = Nothing
-            sr1 = Nothing
+            If System.IO.File.Exists(strXLS) Then
+                Dim fs1 As FileStream
+                fs1 = New FileStream(strXLS, FileMode.Open, FileAccess.Read)
+                Dim sr1 As StreamReader
+                sr1 = New StreamReader(fs1)
+                WordP = WordP & " " & sr1.ReadToEnd
+                sr1.Close()
+                fs1.Close()
+                fs1 = Nothing
+                sr1 = Nothing
+                System.IO.File.Delete(strXLS) ' the export is read, so it is not left in the shared folder
+            End If
             '-------------------------------------------------'
             SetText(lstFiles, G_Lvi.SubItems(3), "Searching Sheet..." & s)
             ' Only non-empty text is passed to the number search.
             If WordP <> Nothing And WordP <> "" Then extractNumbers(WordP)
             WordP = ""
         Next 's
+        If strError <> "" Then
+            SetText(lstFiles, G_Lvi.SubItems(3), strError)
+            errChk = True
+        End If
     End Sub
     Private Sub openPowerPointFiles()
         Dim p As Integer
@@ -171,6 +181,7 @@ Partial Public Class frmMain
         Catch ex As Exception ' error message
             SetText(lstFiles, G_Lvi.SubItems(3), ex.Message)
             errChk = True
+            releaseObjects()
         End Try
     End Sub
     ''' <summary>

@@ -57,6 +57,27 @@ Public Class OfficeTests
         Using form = ShownMain()
             Assert.Equal({"555-123-4567", "555-987-6543"}, Searched(form, xlsx))
         End Using
+
+        ' A text box on each sheet and a chart sheet, which can't be saved as text, between them:
+        ' each sheet's own text box is read, the sheets after the chart are still searched, and the
+        ' chart's error marks the file.
+        Dim sheetXml = Function(number As String) "<worksheet " & SheetNs & "><sheetData><row r=""1""><c r=""A1"" t=""inlineStr""><is><t>" & number & "</t></is></c></row></sheetData><drawing r:id=""rId1""/></worksheet>"
+        Dim drawingRels = Function(drawing As String) "<Relationships xmlns=""http://schemas.openxmlformats.org/package/2006/relationships""><Relationship Id=""rId1"" Target=""../drawings/" & drawing & """ Type=""t""/></Relationships>"
+        Dim drawingXml = Function(number As String) "<xdr:wsDr xmlns:xdr=""http://schemas.openxmlformats.org/drawingml/2006/spreadsheetDrawing"" xmlns:a=""http://schemas.openxmlformats.org/drawingml/2006/main""><xdr:twoCellAnchor><xdr:sp>" &
+            "<xdr:nvSpPr><xdr:cNvSpPr txBox=""1""/></xdr:nvSpPr><xdr:txBody><a:p><a:r><a:t>" & number & "</a:t></a:r></a:p></xdr:txBody></xdr:sp></xdr:twoCellAnchor></xdr:wsDr>"
+        xlsx = WritePackage("b.xlsx",
+            "xl/workbook.xml", "<workbook " & SheetNs & "><sheets><sheet name=""One"" sheetId=""1"" r:id=""rId1""/><sheet name=""Chart"" sheetId=""3"" r:id=""rId3""/><sheet name=""Two"" sheetId=""2"" r:id=""rId2""/></sheets></workbook>",
+            "xl/_rels/workbook.xml.rels", "<Relationships xmlns=""http://schemas.openxmlformats.org/package/2006/relationships"">" &
+                "<Relationship Id=""rId1"" Target=""worksheets/sheet1.xml"" Type=""t""/><Relationship Id=""rId2"" Target=""worksheets/sheet2.xml"" Type=""t""/><Relationship Id=""rId3"" Target=""chartsheets/sheet1.xml"" Type=""t""/></Relationships>",
+            "xl/worksheets/sheet1.xml", sheetXml("555-123-4567"), "xl/worksheets/_rels/sheet1.xml.rels", drawingRels("drawing1.xml"), "xl/drawings/drawing1.xml", drawingXml("555-111-2222"),
+            "xl/chartsheets/sheet1.xml", "<chartsheet " & SheetNs & "/>",
+            "xl/worksheets/sheet2.xml", sheetXml("555-987-6543"), "xl/worksheets/_rels/sheet2.xml.rels", drawingRels("drawing2.xml"), "xl/drawings/drawing2.xml", drawingXml("555-333-4444"))
+        Using form = ShownMain()
+            form.addFilesToList({xlsx})
+            Assert.Equal({"555-111-2222", "555-123-4567", "555-333-4444", "555-987-6543"}, RowTexts(form.lstNumbersList, 1))
+            Assert.Equal("Unique: 4, Duplicate: 0", form.lstFiles.Items(0).SubItems(2).Text)
+            Assert.Equal(Drawing.Color.DarkRed, form.lstFiles.Items(0).ForeColor)
+        End Using
     End Sub
 
     <Fact>
