@@ -180,6 +180,8 @@ fcfa:
         ElseIf FileExtenstion = ".pu" Then
             openAndCountPublisherFiles()
         End If
+        ' A file whose search failed is closed here too, not left open until the batch ends.
+        releaseObjects()
     End Sub
 
     Private Sub openWordFiles()
@@ -240,7 +242,6 @@ fcfa:
             Call SetText(lstFiles, G_Lvi.SubItems(3), ex.Message)
             ' errChk is read by the loop in initiateAnalyzingFiles to mark the row as failed.
             errChk = True
-            releaseObjects()
         End Try
 
     End Sub
@@ -292,7 +293,6 @@ fcfa:
         Catch ex As Exception
             SetText(lstFiles, G_Lvi.SubItems(3), ex.Message)
             errChk = True
-            releaseObjects()
         End Try
     End Sub
 
@@ -316,7 +316,6 @@ fcfa:
         Catch ex As Exception
             SetText(lstFiles, G_Lvi.SubItems(3), ex.Message)
             errChk = True
-            releaseObjects()
         End Try
     End Sub
 

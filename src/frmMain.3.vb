@@ -34,7 +34,6 @@ Partial Public Class frmMain
             ' failed.
             SetText(lstFiles, G_Lvi.SubItems(3), ex.Message) ' error message
             errChk = True
-            releaseObjects()
             Thread.CurrentThread.CurrentCulture = thread_culture ' must reverse, DO NOT DELETE
         End Try
     End Sub
@@ -181,7 +180,6 @@ Partial Public Class frmMain
         Catch ex As Exception ' error message
             SetText(lstFiles, G_Lvi.SubItems(3), ex.Message)
             errChk = True
-            releaseObjects()
         End Try
     End Sub
     ''' <summary>
