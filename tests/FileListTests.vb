@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' J2, J3: adding a folder's files, removing files.
+''' Adding a folder's files, removing files.
 ''' </summary>
 Public Class FileListTests
     ''' <summary>

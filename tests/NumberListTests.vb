@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' J7 to J10 and J14: saving, clearing, removing duplicates and filtering the phone number list.
+''' Saving, clearing, removing duplicates and filtering the phone number list.
 ''' </summary>
 Public Class NumberListTests
     Private Const Numbers As String = "555-123-4567, +44 20 7946 0958, 555-123-4567, 020 7946 0000"

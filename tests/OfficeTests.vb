@@ -2,7 +2,7 @@ Imports System.IO.Compression
 Imports System.Text
 
 ''' <summary>
-''' J6: Word, Excel, PowerPoint, PDF and Publisher files searched through frmMain.
+''' Word, Excel, PowerPoint, PDF and Publisher files searched through frmMain.
 ''' </summary>
 Public Class OfficeTests
     Private Const WordNs As String = "xmlns:w=""http://schemas.openxmlformats.org/wordprocessingml/2006/main"""

@@ -1,7 +1,7 @@
 Imports System.Text
 
 ''' <summary>
-''' J0, J1, J4, J5: the window, adding files and the search over them.
+''' The window, adding files and the search over them.
 ''' </summary>
 Public Class SearchTests
     <Fact>

@@ -2,7 +2,7 @@ Imports System.Net
 Imports System.Net.Sockets
 
 ''' <summary>
-''' J11 to J13: activation, exit and about.
+''' Activation, exit and about.
 ''' </summary>
 Public Class WindowTests
     ''' <summary>
