@@ -6,7 +6,6 @@ Partial Public Class frmMain
 
     Private Sub openExcelFiles()
         resetCounters()
-        Dim oSheets As Object = Nothing
         '------------------------------------------------------------------------------'
         Dim thread_culture As Globalization.CultureInfo
         thread_culture = Thread.CurrentThread.CurrentCulture
@@ -40,7 +39,6 @@ Partial Public Class frmMain
     Private Sub countExcelFiles()
         Dim oShape As Object
         Dim i As Integer
-        Dim PN As New PhoneNumbersClass
         '----------'
         Dim StrPath As String
         Dim strTemp1 As String

@@ -29,17 +29,15 @@ Partial Public Class frmMain
         FileExtenstion = ""
         txtEmails.Text = ""
 
-        Dim TotalFiles As Integer = 0
-
 
         removeDuplicate = chkRemDups.Checked
         Try
-            Dim g = CreateObject("Word.Application")
+            Dim oWordApp = CreateObject("Word.Application")
             ' If Word cannot be created, officeVersion stays 0. The test below then treats the
             ' machine as having Office 11 or older.
-            officeVersion = g.Version
-            g.Quit(False)
-            g = Nothing
+            officeVersion = oWordApp.Version
+            oWordApp.Quit(False)
+            oWordApp = Nothing
             Application.DoEvents()
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -81,8 +79,8 @@ Partial Public Class frmMain
                 Catch ex As Exception
                     errChk = True
                     lvi.SubItems(3).Text = "File Format is not Supported or File is Corrupt!"
-                    ' Jumps past extraction. errChk makes the row red at fcfa.
-                    GoTo fcfa
+                    ' Jumps past extraction. errChk makes the row red at markFile.
+                    GoTo markFile
                 End Try
                 Try
                     With txtTemp
@@ -107,11 +105,11 @@ Partial Public Class frmMain
                 If chkExcelComp = False And officeVersion <= 11 Then
                     ' Five characters means a dot plus four letters, e.g. ".docx". With Office 11
                     ' or older and no compatibility pack, such files are skipped. Like a file that
-                    ' can't be read, the row keeps this message and is marked at fcfa.
+                    ' can't be read, the row keeps this message and is marked at markFile.
                     If chkExt.Length = 5 And chkExt <> ".html" Then
                         lvi.SubItems(3).Text = "Office Compatibility Pack for 2007 is NOT Installed..."
                         errChk = True
-                        GoTo fcfa
+                        GoTo markFile
                     End If
                 End If
                 Try
@@ -137,7 +135,7 @@ Partial Public Class frmMain
                 End Try
 
             End If
-fcfa:
+markFile:
             If errChk = False Then
                 lvi.SubItems(3).Text = "Done..."
 
@@ -209,13 +207,13 @@ fcfa:
             End Try
 
             oWord.Visible = False
-            Dim officeVersion As Boolean
+            Dim oldWord As Boolean
 
             Try
                 ' Word 11 and older uses Documents.Open. If the first open throws, the catch
                 ' retries with Documents.Open.
-                officeVersion = If(oWord.Version <= 11, True, False)
-                If officeVersion = True Then
+                oldWord = oWord.Version <= 11
+                If oldWord = True Then
                     oDoc = oWord.Documents.Open(FileName:=FileToProcess, ConfirmConversions:=False, ReadOnly:=False, AddToRecentFiles:=False, PasswordDocument:="", PasswordTemplate:="", Revert:=False, WritePasswordDocument:="", WritePasswordTemplate:="", Format:=0, Encoding:=65001, OpenAndRepair:=False)
                 Else
                     oDoc = oWord.Documents.OpenNoRepairDialog(FileName:=FileToProcess, ConfirmConversions:=False, ReadOnly:=False, AddToRecentFiles:=False, PasswordDocument:="", PasswordTemplate:="", Revert:=False, WritePasswordDocument:="", WritePasswordTemplate:="", Format:=0, Encoding:=65001, OpenAndRepair:=False)
@@ -331,11 +329,11 @@ fcfa:
     ''' </summary>
     Private Sub extractNumbers(ByVal text As String)
         Dim PN As New PhoneNumbersClass
-        Dim oVar As MatchCollection = PN.FindNumbers(text)
+        Dim matches As MatchCollection = PN.FindNumbers(text)
         If lstNumbersList.InvokeRequired Then
-            lstNumbersList.Invoke(New AddIteminList(AddressOf addNumbersToList), lstNumbersList, oVar)
+            lstNumbersList.Invoke(New AddIteminList(AddressOf addNumbersToList), lstNumbersList, matches)
         Else
-            addNumbersToList(lstNumbersList, oVar)
+            addNumbersToList(lstNumbersList, matches)
         End If
     End Sub
 
@@ -343,8 +341,8 @@ fcfa:
     ''' Counts each match for the file and the search, and lists it unless removeDuplicate holds
     ''' it back as already found; the filter may hold it back too.
     ''' </summary>
-    Private Sub addNumbersToList(ByVal des_ctrl As Object, ByVal oVar As MatchCollection)
-        For Each oMatch As Match In oVar
+    Private Sub addNumbersToList(ByVal des_ctrl As Object, ByVal matches As MatchCollection)
+        For Each oMatch As Match In matches
             AllNumbersList.Add(oMatch.Value)
             If UniqueNumbersList.ContainsKey(oMatch.Value) Then
                 UniqueNumbersList(oMatch.Value) += 1
@@ -376,11 +374,11 @@ fcfa:
     ''' <summary>
     ''' Sets a list row's sub-item text from any thread.
     ''' </summary>
-    Private Sub SetText(ByVal iControl As Object, ByVal temp As Object, ByVal text As String)
+    Private Sub SetText(ByVal iControl As Object, ByVal subItem As Object, ByVal text As String)
         If iControl.InvokeRequired Then
-            iControl.Invoke(New SetControlText(AddressOf SetText), iControl, temp, text)
+            iControl.Invoke(New SetControlText(AddressOf SetText), iControl, subItem, text)
         Else
-            temp.Text = text
+            subItem.Text = text
         End If
     End Sub
 
