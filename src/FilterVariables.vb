@@ -1,14 +1,5 @@
-''' <summary>
-''' All members are Shared, so one copy serves the whole process and values persist until changed.
-''' </summary>
 Class FilterVariables
-    ''' <summary>
-    ''' Starts False, so filtering stays off until set.
-    ''' </summary>
     Friend Shared FilterApply As Boolean = False
-    ''' <summary>
-    ''' Lists start empty, never Nothing.
-    ''' </summary>
     Friend Shared rem_startwith As New List(Of String)
     Friend Shared rem_endwith As New List(Of String)
     Friend Shared rem_stringwithin As New List(Of String)

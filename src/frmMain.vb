@@ -2,53 +2,20 @@
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Fields declared without New start as Nothing, so a new List must be assigned before the
-    ''' first Add or Count, or a NullReferenceException follows.
-    ''' </summary>
     Private AllNumbersList As List(Of String)
-    ''' <summary>
-    ''' Dictionary keys are compared ordinally and case-sensitively by default, so "555 1234" and
-    ''' "5551234" count as two different keys. Add with a key already present throws
-    ''' ArgumentException, while assigning through the indexer overwrites the value. The field is
-    ''' Nothing until a New Dictionary is assigned.
-    ''' </summary>
     Private UniqueNumbersList As Dictionary(Of String, Integer)
-    ''' <summary>
-    ''' An array field is Nothing until assigned or ReDim'd, so UBound or Length on it before then
-    ''' throws.
-    ''' </summary>
     Dim arrMain() As String
     Dim chkEmailFound As Boolean
-    ''' <summary>
-    ''' A class-level Dim is Private to this class, and a Boolean starts False.
-    ''' </summary>
     Dim removeDuplicate As Boolean
-    ''' <summary>
-    ''' oWord, oExcel, oPPT, oPDF and oPub are typed Object, so their member calls are late bound.
-    ''' That needs Option Strict Off, and a misspelt member name fails only at run time with
-    ''' MissingMemberException, not at compile time.
-    ''' </summary>
     Dim oWord As Object
-    ''' <summary>
-    ''' With the = operator Visual Basic treats a Nothing String as equal to "", while String
-    ''' methods called on Nothing throw NullReferenceException.
-    ''' </summary>
     Dim chkExt As String
     Dim oExcel As Object
     Dim oPPT As Object
     Dim oPDF As Object
     Dim oPub As Object
 
-    ''' <summary>
-    ''' Nothing until a column is assigned, so any comparison with it must allow for Nothing.
-    ''' </summary>
     Private m_SortingColumn As ColumnHeader
 
-    ''' <summary>
-    ''' Counts kept as Double stay exact for whole numbers up to 2^53 (9,007,199,254,740,992), so
-    ''' adding many per-file counts loses nothing in practice. All start at 0.
-    ''' </summary>
     Dim delWords As Double
     Dim delLines As Double
     Dim delPages As Double
@@ -57,9 +24,6 @@ Partial Public Class frmMain
     Dim delAmount As Double
     Dim chkOffice As Boolean
     Dim errChk As Boolean
-    ''' <summary>
-    ''' Starts False, so processing runs until something sets it True.
-    ''' </summary>
     Dim stopPro As Boolean       'variable for stoping the process
 
     'for MS Offices and PDF File **************************************************
@@ -75,10 +39,6 @@ Partial Public Class frmMain
     Dim totPage As Double
     Dim totChar As Double
     Dim totChars As Double
-    ''' <summary>
-    ''' Long holds values up to about 9.2e18, so these per-run and per-file counts cannot overflow
-    ''' on any realistic file set, unlike the Integer counters below.
-    ''' </summary>
     Dim AlldupNumbersCount As Long
     Dim NumbersCount_perFile As Long
     Dim dupNumbersCount_perFile As Long
@@ -87,25 +47,10 @@ Partial Public Class frmMain
     Dim FileExtenstion As String
     Dim G_Lvi As ListViewItem
     Dim oDocTemp As Object
-    ''' <summary>
-    ''' Nothing until an array is assigned; indexing or Length on it before then throws.
-    ''' </summary>
     Dim procName As System.Diagnostics.Process()
-    ''' <summary>
-    ''' In Visual Basic the As clause covers every name in the list, so procCount, duplicateCounter
-    ''' and uniqueCounter are all Integer and start at 0. An Integer past 2,147,483,647 raises
-    ''' OverflowException while integer overflow checks are on.
-    ''' </summary>
     Dim procCount, duplicateCounter, uniqueCounter As Integer
 
-    ''' <summary>
-    ''' An Integer that starts at 0.
-    ''' </summary>
     Dim filterCount As Integer
-    ''' <summary>
-    ''' Holds no form until an instance is created with New, so showing it first needs that
-    ''' assignment.
-    ''' </summary>
     Dim frmLogIn As loginForm
     Dim source As String
 
@@ -116,10 +61,6 @@ Partial Public Class frmMain
 
     Friend WithEvents cmdSaveReport As System.Windows.Forms.ToolStripButton
     Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
-    ''' <summary>
-    ''' This is a second, separate worker. Each BackgroundWorker throws InvalidOperationException if
-    ''' RunWorkerAsync is called while it is already busy.
-    ''' </summary>
     Friend WithEvents My_BgWorker As System.ComponentModel.BackgroundWorker
 
 #Region "File list"
