@@ -19,7 +19,7 @@ Partial Public Class frmMain
 
     Delegate Sub AddItemsTo(ByVal des_ctrl As Object, ByVal i As Integer, ByVal Filename As String, ByVal Filepath As String)
     Delegate Sub AddIteminList(ByVal des_ctrl As Object, ByVal matches As MatchCollection)
-    Delegate Sub AddItemsToEmailList(ByVal des_ctrl As Object, ByVal Filename As String, ByVal Filepath As String)
+    Delegate Sub AddItemsToNumberList(ByVal des_ctrl As Object, ByVal Filename As String, ByVal Filepath As String)
     Delegate Sub GetControlObj(ByVal iControl As ListView, ByVal lstKeys As String, ByVal subIndex As Integer, ByVal textStr As Double)
     Delegate Sub SetControlText(ByVal iControl As Object, ByVal subItem As Object, ByVal text As String)
     Delegate Sub GetAndLoadText(ByVal des_ctrl As RichTextBox, ByVal Filename As String)

@@ -8,7 +8,7 @@ Partial Class frmMain
     Private WithEvents tdv_radio As System.Windows.Forms.RadioButton
     Private WithEvents nlv_radio As System.Windows.Forms.RadioButton
     Private WithEvents csv_radio As System.Windows.Forms.RadioButton
-    Private WithEvents btnClearEmails As System.Windows.Forms.Button
+    Private WithEvents btnClearNumbers As System.Windows.Forms.Button
     Private WithEvents btnHideSave As System.Windows.Forms.Button
     Private WithEvents chkOtherSlides As System.Windows.Forms.CheckBox
     Private WithEvents CheckBox6 As System.Windows.Forms.CheckBox

@@ -27,7 +27,7 @@ Partial Public Class frmMain
 
         FileToProcess = ""
         FileExtenstion = ""
-        txtEmails.Text = ""
+        txtNumbers.Text = ""
 
 
         removeDuplicate = chkRemDups.Checked
@@ -62,7 +62,7 @@ Partial Public Class frmMain
             ' worker and with extractNumbers.
             dupNumbersCount_perFile = 0
             NumbersCount_perFile = 0
-            chkEmailFound = False
+            chkNumberFound = False
             lvi.SubItems(3).Text = "Processing..."
             lblStatusPro.Text = "Processing..." & lvi.Text & vbCrLf & "File : " & lvi.Index + 1 & " / " & lstFiles.Items.Count
             Application.DoEvents()

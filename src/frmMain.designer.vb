@@ -69,11 +69,11 @@ Partial Class frmMain
         Me.ToolStrip2 = New System.Windows.Forms.ToolStrip()
         Me.tlsAddFiles = New System.Windows.Forms.ToolStripButton()
         Me.tlsAddFolders = New System.Windows.Forms.ToolStripButton()
-        Me.tlsSaveEmails = New System.Windows.Forms.ToolStripButton()
+        Me.tlsSaveNumbers = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator()
         Me.tlsClearFiles = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripSeparator4 = New System.Windows.Forms.ToolStripSeparator()
-        Me.tlsFilterEmails = New System.Windows.Forms.ToolStripButton()
+        Me.tlsFilterNumbers = New System.Windows.Forms.ToolStripButton()
         Me.tlsActivate = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripSeparator5 = New System.Windows.Forms.ToolStripSeparator()
         Me.tlsExtract = New System.Windows.Forms.ToolStripButton()
@@ -129,17 +129,17 @@ Partial Class frmMain
         Me.lstNumbersList = New System.Windows.Forms.ListView()
         Me.ColumnHeader4 = New System.Windows.Forms.ColumnHeader()
         Me.ColumnHeader6 = New System.Windows.Forms.ColumnHeader()
-        Me.txtEmails = New System.Windows.Forms.RichTextBox()
-        Me.panelEmails = New System.Windows.Forms.Panel()
-        Me.tblEmailNavigation = New System.Windows.Forms.TableLayoutPanel()
-        Me.btnClearEmails = New System.Windows.Forms.Button()
+        Me.txtNumbers = New System.Windows.Forms.RichTextBox()
+        Me.panelNumbers = New System.Windows.Forms.Panel()
+        Me.tblNumberNavigation = New System.Windows.Forms.TableLayoutPanel()
+        Me.btnClearNumbers = New System.Windows.Forms.Button()
         Me.Save_button = New System.Windows.Forms.Button()
         Me.filter_button = New System.Windows.Forms.Button()
         Me.setting_button = New System.Windows.Forms.Button()
         Me.panelSave = New System.Windows.Forms.Panel()
         Me.btnHideSave = New System.Windows.Forms.Button()
         Me.btnCancelSave = New System.Windows.Forms.Button()
-        Me.btnSaveEmails = New System.Windows.Forms.Button()
+        Me.btnSaveNumbers = New System.Windows.Forms.Button()
         Me.Label9 = New System.Windows.Forms.Label()
         Me.tdv_radio = New System.Windows.Forms.RadioButton()
         Me.nlv_radio = New System.Windows.Forms.RadioButton()
@@ -263,8 +263,8 @@ Partial Class frmMain
         Me.SplitContainer3.Panel1.SuspendLayout()
         Me.SplitContainer3.Panel2.SuspendLayout()
         Me.SplitContainer3.SuspendLayout()
-        Me.panelEmails.SuspendLayout()
-        Me.tblEmailNavigation.SuspendLayout()
+        Me.panelNumbers.SuspendLayout()
+        Me.tblNumberNavigation.SuspendLayout()
         Me.panelSave.SuspendLayout()
         Me.mnuMain.SuspendLayout()
         Me.panelSearchDir.SuspendLayout()
@@ -818,7 +818,7 @@ Partial Class frmMain
         Me.ToolStrip2.BackColor = System.Drawing.Color.Transparent
         Me.ToolStrip2.Dock = System.Windows.Forms.DockStyle.Fill
         Me.ToolStrip2.ImageScalingSize = New System.Drawing.Size(20, 20)
-        Me.ToolStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tlsAddFiles, Me.tlsAddFolders, Me.tlsSaveEmails, Me.ToolStripSeparator3, Me.tlsClearFiles, Me.ToolStripSeparator4, Me.tlsFilterEmails, Me.tlsActivate, Me.ToolStripSeparator5, Me.tlsExtract})
+        Me.ToolStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tlsAddFiles, Me.tlsAddFolders, Me.tlsSaveNumbers, Me.ToolStripSeparator3, Me.tlsClearFiles, Me.ToolStripSeparator4, Me.tlsFilterNumbers, Me.tlsActivate, Me.ToolStripSeparator5, Me.tlsExtract})
         Me.ToolStrip2.Location = New System.Drawing.Point(0, 25)
         Me.ToolStrip2.Name = "ToolStrip2"
         Me.ToolStrip2.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
@@ -846,15 +846,15 @@ Partial Class frmMain
         Me.tlsAddFolders.Text = "&Open"
         Me.tlsAddFolders.ToolTipText = "Add Folder"
         '
-        'tlsSaveEmails
+        'tlsSaveNumbers
         '
-        Me.tlsSaveEmails.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.tlsSaveEmails.Image = Global.PhoneNumberFilesExt.My.Resources.Resources.page_save_16
-        Me.tlsSaveEmails.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.tlsSaveEmails.Name = "tlsSaveEmails"
-        Me.tlsSaveEmails.Size = New System.Drawing.Size(24, 28)
-        Me.tlsSaveEmails.Text = "&Save"
-        Me.tlsSaveEmails.ToolTipText = "Save Extracted Phone Numbers"
+        Me.tlsSaveNumbers.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.tlsSaveNumbers.Image = Global.PhoneNumberFilesExt.My.Resources.Resources.page_save_16
+        Me.tlsSaveNumbers.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tlsSaveNumbers.Name = "tlsSaveNumbers"
+        Me.tlsSaveNumbers.Size = New System.Drawing.Size(24, 28)
+        Me.tlsSaveNumbers.Text = "&Save"
+        Me.tlsSaveNumbers.ToolTipText = "Save Extracted Phone Numbers"
         '
         'ToolStripSeparator3
         '
@@ -876,15 +876,15 @@ Partial Class frmMain
         Me.ToolStripSeparator4.Name = "ToolStripSeparator4"
         Me.ToolStripSeparator4.Size = New System.Drawing.Size(6, 31)
         '
-        'tlsFilterEmails
+        'tlsFilterNumbers
         '
-        Me.tlsFilterEmails.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.tlsFilterEmails.Image = Global.PhoneNumberFilesExt.My.Resources.Resources.filter_16x16
-        Me.tlsFilterEmails.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.tlsFilterEmails.Name = "tlsFilterEmails"
-        Me.tlsFilterEmails.Size = New System.Drawing.Size(24, 28)
-        Me.tlsFilterEmails.Text = "He&lp"
-        Me.tlsFilterEmails.ToolTipText = "Filter Phone Numbers"
+        Me.tlsFilterNumbers.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.tlsFilterNumbers.Image = Global.PhoneNumberFilesExt.My.Resources.Resources.filter_16x16
+        Me.tlsFilterNumbers.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tlsFilterNumbers.Name = "tlsFilterNumbers"
+        Me.tlsFilterNumbers.Size = New System.Drawing.Size(24, 28)
+        Me.tlsFilterNumbers.Text = "He&lp"
+        Me.tlsFilterNumbers.ToolTipText = "Filter Phone Numbers"
         '
         'tlsActivate
         '
@@ -1590,12 +1590,12 @@ Partial Class frmMain
         'SplitContainer3.Panel1
         '
         Me.SplitContainer3.Panel1.Controls.Add(Me.lstNumbersList)
-        Me.SplitContainer3.Panel1.Controls.Add(Me.txtEmails)
+        Me.SplitContainer3.Panel1.Controls.Add(Me.txtNumbers)
         Me.SplitContainer3.Panel1MinSize = 75
         '
         'SplitContainer3.Panel2
         '
-        Me.SplitContainer3.Panel2.Controls.Add(Me.panelEmails)
+        Me.SplitContainer3.Panel2.Controls.Add(Me.panelNumbers)
         Me.SplitContainer3.Size = New System.Drawing.Size(1176, 279)
         Me.SplitContainer3.SplitterDistance = 219
         Me.SplitContainer3.TabIndex = 113
@@ -1626,59 +1626,59 @@ Partial Class frmMain
         Me.ColumnHeader6.Text = "Phone Numbers"
         Me.ColumnHeader6.Width = 503
         '
-        'txtEmails
+        'txtNumbers
         '
-        Me.txtEmails.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.txtEmails.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.txtEmails.Location = New System.Drawing.Point(0, 0)
-        Me.txtEmails.Name = "txtEmails"
-        Me.txtEmails.Size = New System.Drawing.Size(1176, 219)
-        Me.txtEmails.TabIndex = 111
-        Me.txtEmails.Text = ""
+        Me.txtNumbers.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.txtNumbers.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.txtNumbers.Location = New System.Drawing.Point(0, 0)
+        Me.txtNumbers.Name = "txtNumbers"
+        Me.txtNumbers.Size = New System.Drawing.Size(1176, 219)
+        Me.txtNumbers.TabIndex = 111
+        Me.txtNumbers.Text = ""
         '
-        'panelEmails
+        'panelNumbers
         '
-        Me.panelEmails.Controls.Add(Me.tblEmailNavigation)
-        Me.panelEmails.Controls.Add(Me.panelSave)
-        Me.panelEmails.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.panelEmails.Location = New System.Drawing.Point(0, 0)
-        Me.panelEmails.Name = "panelEmails"
-        Me.panelEmails.Size = New System.Drawing.Size(1176, 56)
-        Me.panelEmails.TabIndex = 0
+        Me.panelNumbers.Controls.Add(Me.tblNumberNavigation)
+        Me.panelNumbers.Controls.Add(Me.panelSave)
+        Me.panelNumbers.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.panelNumbers.Location = New System.Drawing.Point(0, 0)
+        Me.panelNumbers.Name = "panelNumbers"
+        Me.panelNumbers.Size = New System.Drawing.Size(1176, 56)
+        Me.panelNumbers.TabIndex = 0
         '
-        'tblEmailNavigation
+        'tblNumberNavigation
         '
-        Me.tblEmailNavigation.CellBorderStyle = System.Windows.Forms.TableLayoutPanelCellBorderStyle.[Single]
-        Me.tblEmailNavigation.ColumnCount = 4
-        Me.tblEmailNavigation.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 15.0!))
-        Me.tblEmailNavigation.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 30.0!))
-        Me.tblEmailNavigation.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 28.0!))
-        Me.tblEmailNavigation.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 27.0!))
-        Me.tblEmailNavigation.Controls.Add(Me.btnClearEmails, 0, 0)
-        Me.tblEmailNavigation.Controls.Add(Me.Save_button, 0, 0)
-        Me.tblEmailNavigation.Controls.Add(Me.filter_button, 0, 0)
-        Me.tblEmailNavigation.Controls.Add(Me.setting_button, 0, 0)
-        Me.tblEmailNavigation.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.tblEmailNavigation.Location = New System.Drawing.Point(0, 0)
-        Me.tblEmailNavigation.Name = "tblEmailNavigation"
-        Me.tblEmailNavigation.RowCount = 1
-        Me.tblEmailNavigation.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
-        Me.tblEmailNavigation.Size = New System.Drawing.Size(1176, 56)
-        Me.tblEmailNavigation.TabIndex = 112
+        Me.tblNumberNavigation.CellBorderStyle = System.Windows.Forms.TableLayoutPanelCellBorderStyle.[Single]
+        Me.tblNumberNavigation.ColumnCount = 4
+        Me.tblNumberNavigation.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 15.0!))
+        Me.tblNumberNavigation.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 30.0!))
+        Me.tblNumberNavigation.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 28.0!))
+        Me.tblNumberNavigation.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 27.0!))
+        Me.tblNumberNavigation.Controls.Add(Me.btnClearNumbers, 0, 0)
+        Me.tblNumberNavigation.Controls.Add(Me.Save_button, 0, 0)
+        Me.tblNumberNavigation.Controls.Add(Me.filter_button, 0, 0)
+        Me.tblNumberNavigation.Controls.Add(Me.setting_button, 0, 0)
+        Me.tblNumberNavigation.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.tblNumberNavigation.Location = New System.Drawing.Point(0, 0)
+        Me.tblNumberNavigation.Name = "tblNumberNavigation"
+        Me.tblNumberNavigation.RowCount = 1
+        Me.tblNumberNavigation.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
+        Me.tblNumberNavigation.Size = New System.Drawing.Size(1176, 56)
+        Me.tblNumberNavigation.TabIndex = 112
         '
-        'btnClearEmails
+        'btnClearNumbers
         '
-        Me.btnClearEmails.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.btnClearEmails.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnClearEmails.ForeColor = System.Drawing.Color.Indigo
-        Me.btnClearEmails.Image = Global.PhoneNumberFilesExt.My.Resources.Resources.ed_delete
-        Me.btnClearEmails.Location = New System.Drawing.Point(532, 4)
-        Me.btnClearEmails.Name = "btnClearEmails"
-        Me.btnClearEmails.Size = New System.Drawing.Size(321, 48)
-        Me.btnClearEmails.TabIndex = 16
-        Me.btnClearEmails.Text = "Clear Phone Numbers"
-        Me.btnClearEmails.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
-        Me.btnClearEmails.UseVisualStyleBackColor = True
+        Me.btnClearNumbers.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.btnClearNumbers.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnClearNumbers.ForeColor = System.Drawing.Color.Indigo
+        Me.btnClearNumbers.Image = Global.PhoneNumberFilesExt.My.Resources.Resources.ed_delete
+        Me.btnClearNumbers.Location = New System.Drawing.Point(532, 4)
+        Me.btnClearNumbers.Name = "btnClearNumbers"
+        Me.btnClearNumbers.Size = New System.Drawing.Size(321, 48)
+        Me.btnClearNumbers.TabIndex = 16
+        Me.btnClearNumbers.Text = "Clear Phone Numbers"
+        Me.btnClearNumbers.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
+        Me.btnClearNumbers.UseVisualStyleBackColor = True
         '
         'Save_button
         '
@@ -1734,7 +1734,7 @@ Partial Class frmMain
         Me.panelSave.BackColor = System.Drawing.Color.WhiteSmoke
         Me.panelSave.Controls.Add(Me.btnHideSave)
         Me.panelSave.Controls.Add(Me.btnCancelSave)
-        Me.panelSave.Controls.Add(Me.btnSaveEmails)
+        Me.panelSave.Controls.Add(Me.btnSaveNumbers)
         Me.panelSave.Controls.Add(Me.Label9)
         Me.panelSave.Controls.Add(Me.tdv_radio)
         Me.panelSave.Controls.Add(Me.nlv_radio)
@@ -1773,17 +1773,17 @@ Partial Class frmMain
         Me.btnCancelSave.Text = "Cancel"
         Me.btnCancelSave.UseVisualStyleBackColor = True
         '
-        'btnSaveEmails
+        'btnSaveNumbers
         '
-        Me.btnSaveEmails.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnSaveEmails.ForeColor = System.Drawing.Color.DarkRed
-        Me.btnSaveEmails.Location = New System.Drawing.Point(497, 3)
-        Me.btnSaveEmails.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
-        Me.btnSaveEmails.Name = "btnSaveEmails"
-        Me.btnSaveEmails.Size = New System.Drawing.Size(119, 21)
-        Me.btnSaveEmails.TabIndex = 73
-        Me.btnSaveEmails.Text = "Save Numbers"
-        Me.btnSaveEmails.UseVisualStyleBackColor = True
+        Me.btnSaveNumbers.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnSaveNumbers.ForeColor = System.Drawing.Color.DarkRed
+        Me.btnSaveNumbers.Location = New System.Drawing.Point(497, 3)
+        Me.btnSaveNumbers.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
+        Me.btnSaveNumbers.Name = "btnSaveNumbers"
+        Me.btnSaveNumbers.Size = New System.Drawing.Size(119, 21)
+        Me.btnSaveNumbers.TabIndex = 73
+        Me.btnSaveNumbers.Text = "Save Numbers"
+        Me.btnSaveNumbers.UseVisualStyleBackColor = True
         '
         'Label9
         '
@@ -2663,8 +2663,8 @@ Partial Class frmMain
         Me.SplitContainer3.Panel2.ResumeLayout(False)
         CType(Me.SplitContainer3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.SplitContainer3.ResumeLayout(False)
-        Me.panelEmails.ResumeLayout(False)
-        Me.tblEmailNavigation.ResumeLayout(False)
+        Me.panelNumbers.ResumeLayout(False)
+        Me.tblNumberNavigation.ResumeLayout(False)
         Me.panelSave.ResumeLayout(False)
         Me.panelSave.PerformLayout()
         Me.mnuMain.ResumeLayout(False)
@@ -2735,11 +2735,11 @@ Partial Class frmMain
     Friend WithEvents ToolStrip2 As System.Windows.Forms.ToolStrip
     Friend WithEvents tlsAddFiles As System.Windows.Forms.ToolStripButton
     Friend WithEvents tlsAddFolders As System.Windows.Forms.ToolStripButton
-    Friend WithEvents tlsSaveEmails As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tlsSaveNumbers As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents tlsClearFiles As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents tlsFilterEmails As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tlsFilterNumbers As System.Windows.Forms.ToolStripButton
     Friend WithEvents tlsActivate As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents tlsExtract As System.Windows.Forms.ToolStripButton
@@ -2782,12 +2782,12 @@ Partial Class frmMain
     Friend WithEvents lstNumbersList As System.Windows.Forms.ListView
     Friend WithEvents ColumnHeader4 As System.Windows.Forms.ColumnHeader
     Friend WithEvents ColumnHeader6 As System.Windows.Forms.ColumnHeader
-    Friend WithEvents txtEmails As System.Windows.Forms.RichTextBox
-    Friend WithEvents panelEmails As System.Windows.Forms.Panel
-    Friend WithEvents tblEmailNavigation As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents txtNumbers As System.Windows.Forms.RichTextBox
+    Friend WithEvents panelNumbers As System.Windows.Forms.Panel
+    Friend WithEvents tblNumberNavigation As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents panelSave As System.Windows.Forms.Panel
     Friend WithEvents btnCancelSave As System.Windows.Forms.Button
-    Friend WithEvents btnSaveEmails As System.Windows.Forms.Button
+    Friend WithEvents btnSaveNumbers As System.Windows.Forms.Button
     Friend WithEvents Label9 As System.Windows.Forms.Label
     Friend WithEvents Panel14 As System.Windows.Forms.Panel
     Friend WithEvents Panel15 As System.Windows.Forms.Panel

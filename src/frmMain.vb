@@ -5,7 +5,7 @@ Partial Public Class frmMain
     Private AllNumbersList As List(Of String)
     Private UniqueNumbersList As Dictionary(Of String, Integer)
     Dim arrMain() As String
-    Dim chkEmailFound As Boolean
+    Dim chkNumberFound As Boolean
     Dim removeDuplicate As Boolean
     Dim oWord As Object
     Dim chkExt As String
@@ -220,7 +220,7 @@ Partial Public Class frmMain
 #End Region
 
 #Region "Phone number list"
-    Private Sub Save_button_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Save_button.Click, tlsSaveEmails.Click, mnuSaveReport.Click, mnuPreviewReport.Click
+    Private Sub Save_button_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Save_button.Click, tlsSaveNumbers.Click, mnuSaveReport.Click, mnuPreviewReport.Click
         If lstNumbersList.Items.Count = 0 Then
             MsgBox("There are no phone numbers to save.", MsgBoxStyle.Exclamation)
             Exit Sub
@@ -229,7 +229,7 @@ Partial Public Class frmMain
         panelSave.BringToFront()
     End Sub
 
-    Private Sub btnSaveEmails_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSaveEmails.Click
+    Private Sub btnSaveNumbers_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSaveNumbers.Click
         SaveFileDialog1.FileName = ""
         SaveFileDialog1.Filter = If(csv_radio.Checked, "CSV File (*.csv)|*.csv", "Text File (*.txt)|*.txt")
         If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
@@ -250,7 +250,7 @@ Partial Public Class frmMain
         panelSave.Visible = False
     End Sub
 
-    Private Sub btnClearEmails_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnClearEmails.Click, mnuSaveOption.Click
+    Private Sub btnClearNumbers_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnClearNumbers.Click, mnuSaveOption.Click
         clearNumbers()
     End Sub
 
@@ -261,7 +261,7 @@ Partial Public Class frmMain
         showNumbers()
     End Sub
 
-    Private Sub filter_button_Click(ByVal sender As Object, ByVal e As EventArgs) Handles filter_button.Click, tlsFilterEmails.Click, mnuReportOption.Click
+    Private Sub filter_button_Click(ByVal sender As Object, ByVal e As EventArgs) Handles filter_button.Click, tlsFilterNumbers.Click, mnuReportOption.Click
         Using filter As New frmFilter
             If filter.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
         End Using

@@ -33,7 +33,7 @@ Public Class NumberListTests
     Public Sub ClearEmptiesTheListAndItsCounts()
         Using form = ShownMain()
             SearchText(form, Numbers)
-            Find(Of Button)(form, "btnClearEmails").PerformClick()
+            Find(Of Button)(form, "btnClearNumbers").PerformClick()
             Assert.Empty(form.lstNumbersList.Items)
             Assert.Equal({"0", "0", "0"}, {form.lblTotalNumbers.Text, form.lblDuplicateNumbers.Text, form.lblUniqueNumbers.Text})
             form.mnuRemoveDuplicates.PerformClick()
