@@ -29,7 +29,7 @@ Partial Class frmMain
         Me.Label46 = New System.Windows.Forms.Label()
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.btnExitCancel = New System.Windows.Forms.Button()
-        Me.Button12 = New System.Windows.Forms.Button()
+        Me.btnExitYes = New System.Windows.Forms.Button()
         Me.Panel55 = New System.Windows.Forms.Panel()
         Me.Label47 = New System.Windows.Forms.Label()
         Me.Panel56 = New System.Windows.Forms.Panel()
@@ -160,14 +160,14 @@ Partial Class frmMain
         Me.mnuSaveReport = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuExit = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuTool = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mnuStartCounting = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuStartExtracting = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator12 = New System.Windows.Forms.ToolStripSeparator()
-        Me.mnuReportOption = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuFilterNumbers = New System.Windows.Forms.ToolStripMenuItem()
         Me.RemoveFilterMenu = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mnuSaveOption = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuClearNumbers = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuRemoveDuplicates = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator11 = New System.Windows.Forms.ToolStripSeparator()
-        Me.mnuPreviewReport = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuSaveNumbers = New System.Windows.Forms.ToolStripMenuItem()
         Me.HelpToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuOnlineHelp = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuRegister = New System.Windows.Forms.ToolStripMenuItem()
@@ -364,7 +364,7 @@ Partial Class frmMain
         Me.panelExit.Controls.Add(Me.Label46)
         Me.panelExit.Controls.Add(Me.Panel1)
         Me.panelExit.Controls.Add(Me.btnExitCancel)
-        Me.panelExit.Controls.Add(Me.Button12)
+        Me.panelExit.Controls.Add(Me.btnExitYes)
         Me.panelExit.Controls.Add(Me.Panel55)
         Me.panelExit.Controls.Add(Me.Label47)
         Me.panelExit.Location = New System.Drawing.Point(289, 220)
@@ -444,16 +444,16 @@ Partial Class frmMain
         Me.btnExitCancel.Text = "No"
         Me.btnExitCancel.UseVisualStyleBackColor = True
         '
-        'Button12
+        'btnExitYes
         '
-        Me.Button12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button12.ForeColor = System.Drawing.Color.Maroon
-        Me.Button12.Location = New System.Drawing.Point(82, 95)
-        Me.Button12.Name = "Button12"
-        Me.Button12.Size = New System.Drawing.Size(61, 22)
-        Me.Button12.TabIndex = 29
-        Me.Button12.Text = "Yes"
-        Me.Button12.UseVisualStyleBackColor = True
+        Me.btnExitYes.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnExitYes.ForeColor = System.Drawing.Color.Maroon
+        Me.btnExitYes.Location = New System.Drawing.Point(82, 95)
+        Me.btnExitYes.Name = "btnExitYes"
+        Me.btnExitYes.Size = New System.Drawing.Size(61, 22)
+        Me.btnExitYes.TabIndex = 29
+        Me.btnExitYes.Text = "Yes"
+        Me.btnExitYes.UseVisualStyleBackColor = True
         '
         'Panel55
         '
@@ -1970,29 +1970,29 @@ Partial Class frmMain
         '
         'mnuTool
         '
-        Me.mnuTool.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuStartCounting, Me.ToolStripSeparator12, Me.mnuReportOption, Me.RemoveFilterMenu, Me.mnuSaveOption, Me.mnuRemoveDuplicates, Me.ToolStripSeparator11, Me.mnuPreviewReport})
+        Me.mnuTool.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuStartExtracting, Me.ToolStripSeparator12, Me.mnuFilterNumbers, Me.RemoveFilterMenu, Me.mnuClearNumbers, Me.mnuRemoveDuplicates, Me.ToolStripSeparator11, Me.mnuSaveNumbers})
         Me.mnuTool.Name = "mnuTool"
         Me.mnuTool.Size = New System.Drawing.Size(56, 21)
         Me.mnuTool.Text = "&Tools"
         '
-        'mnuStartCounting
+        'mnuStartExtracting
         '
-        Me.mnuStartCounting.Image = Global.PhoneNumberFilesExt.My.Resources.Resources._014_view
-        Me.mnuStartCounting.Name = "mnuStartCounting"
-        Me.mnuStartCounting.Size = New System.Drawing.Size(323, 26)
-        Me.mnuStartCounting.Text = "Start Extracting Phone Numbers"
+        Me.mnuStartExtracting.Image = Global.PhoneNumberFilesExt.My.Resources.Resources._014_view
+        Me.mnuStartExtracting.Name = "mnuStartExtracting"
+        Me.mnuStartExtracting.Size = New System.Drawing.Size(323, 26)
+        Me.mnuStartExtracting.Text = "Start Extracting Phone Numbers"
         '
         'ToolStripSeparator12
         '
         Me.ToolStripSeparator12.Name = "ToolStripSeparator12"
         Me.ToolStripSeparator12.Size = New System.Drawing.Size(320, 6)
         '
-        'mnuReportOption
+        'mnuFilterNumbers
         '
-        Me.mnuReportOption.Image = Global.PhoneNumberFilesExt.My.Resources.Resources.filter_16x16
-        Me.mnuReportOption.Name = "mnuReportOption"
-        Me.mnuReportOption.Size = New System.Drawing.Size(323, 26)
-        Me.mnuReportOption.Text = "Filter Phone Numbers"
+        Me.mnuFilterNumbers.Image = Global.PhoneNumberFilesExt.My.Resources.Resources.filter_16x16
+        Me.mnuFilterNumbers.Name = "mnuFilterNumbers"
+        Me.mnuFilterNumbers.Size = New System.Drawing.Size(323, 26)
+        Me.mnuFilterNumbers.Text = "Filter Phone Numbers"
         '
         'RemoveFilterMenu
         '
@@ -2001,12 +2001,12 @@ Partial Class frmMain
         Me.RemoveFilterMenu.Size = New System.Drawing.Size(323, 26)
         Me.RemoveFilterMenu.Text = "Remove All Filters"
         '
-        'mnuSaveOption
+        'mnuClearNumbers
         '
-        Me.mnuSaveOption.Image = Global.PhoneNumberFilesExt.My.Resources.Resources.ed_delete
-        Me.mnuSaveOption.Name = "mnuSaveOption"
-        Me.mnuSaveOption.Size = New System.Drawing.Size(323, 26)
-        Me.mnuSaveOption.Text = "Clear Phone Number List"
+        Me.mnuClearNumbers.Image = Global.PhoneNumberFilesExt.My.Resources.Resources.ed_delete
+        Me.mnuClearNumbers.Name = "mnuClearNumbers"
+        Me.mnuClearNumbers.Size = New System.Drawing.Size(323, 26)
+        Me.mnuClearNumbers.Text = "Clear Phone Number List"
         '
         'mnuRemoveDuplicates
         '
@@ -2019,12 +2019,12 @@ Partial Class frmMain
         Me.ToolStripSeparator11.Name = "ToolStripSeparator11"
         Me.ToolStripSeparator11.Size = New System.Drawing.Size(320, 6)
         '
-        'mnuPreviewReport
+        'mnuSaveNumbers
         '
-        Me.mnuPreviewReport.Image = Global.PhoneNumberFilesExt.My.Resources.Resources.page_save_16
-        Me.mnuPreviewReport.Name = "mnuPreviewReport"
-        Me.mnuPreviewReport.Size = New System.Drawing.Size(323, 26)
-        Me.mnuPreviewReport.Text = "Save Extracted Phone Numbers"
+        Me.mnuSaveNumbers.Image = Global.PhoneNumberFilesExt.My.Resources.Resources.page_save_16
+        Me.mnuSaveNumbers.Name = "mnuSaveNumbers"
+        Me.mnuSaveNumbers.Size = New System.Drawing.Size(323, 26)
+        Me.mnuSaveNumbers.Text = "Save Extracted Phone Numbers"
         '
         'HelpToolStripMenuItem1
         '
@@ -2696,7 +2696,7 @@ Partial Class frmMain
     Friend WithEvents Label46 As System.Windows.Forms.Label
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents btnExitCancel As System.Windows.Forms.Button
-    Friend WithEvents Button12 As System.Windows.Forms.Button
+    Friend WithEvents btnExitYes As System.Windows.Forms.Button
     Friend WithEvents Panel55 As System.Windows.Forms.Panel
     Friend WithEvents Label47 As System.Windows.Forms.Label
     Friend WithEvents Panel56 As System.Windows.Forms.Panel
@@ -2805,14 +2805,14 @@ Partial Class frmMain
     Friend WithEvents mnuSaveReport As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuExit As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuTool As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents mnuStartCounting As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuStartExtracting As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator12 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents mnuReportOption As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuFilterNumbers As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RemoveFilterMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents mnuSaveOption As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuClearNumbers As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuRemoveDuplicates As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator11 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents mnuPreviewReport As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSaveNumbers As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HelpToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuOnlineHelp As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuRegister As System.Windows.Forms.ToolStripMenuItem

@@ -186,7 +186,7 @@ Partial Public Class frmMain
 #End Region
 
 #Region "Search"
-    Private Sub btnStart_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnStart.Click, tlsExtract.Click, mnuStartCounting.Click
+    Private Sub btnStart_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnStart.Click, tlsExtract.Click, mnuStartExtracting.Click
         If lstFiles.Items.Count = 0 Then
             MsgBox("Please add files to search first.", MsgBoxStyle.Exclamation)
             Exit Sub
@@ -220,7 +220,7 @@ Partial Public Class frmMain
 #End Region
 
 #Region "Phone number list"
-    Private Sub Save_button_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Save_button.Click, tlsSaveNumbers.Click, mnuSaveReport.Click, mnuPreviewReport.Click
+    Private Sub Save_button_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Save_button.Click, tlsSaveNumbers.Click, mnuSaveReport.Click, mnuSaveNumbers.Click
         If lstNumbersList.Items.Count = 0 Then
             MsgBox("There are no phone numbers to save.", MsgBoxStyle.Exclamation)
             Exit Sub
@@ -250,7 +250,7 @@ Partial Public Class frmMain
         panelSave.Visible = False
     End Sub
 
-    Private Sub btnClearNumbers_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnClearNumbers.Click, mnuSaveOption.Click
+    Private Sub btnClearNumbers_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnClearNumbers.Click, mnuClearNumbers.Click
         clearNumbers()
     End Sub
 
@@ -261,7 +261,7 @@ Partial Public Class frmMain
         showNumbers()
     End Sub
 
-    Private Sub filter_button_Click(ByVal sender As Object, ByVal e As EventArgs) Handles filter_button.Click, tlsFilterNumbers.Click, mnuReportOption.Click
+    Private Sub filter_button_Click(ByVal sender As Object, ByVal e As EventArgs) Handles filter_button.Click, tlsFilterNumbers.Click, mnuFilterNumbers.Click
         Using filter As New frmFilter
             If filter.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
         End Using
@@ -324,7 +324,7 @@ Partial Public Class frmMain
         panelExit.BringToFront()
     End Sub
 
-    Private Sub Button12_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button12.Click
+    Private Sub btnExitYes_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnExitYes.Click
         Me.Close()
     End Sub
 
